@@ -1,0 +1,7 @@
+Option Explicit On
+
+Namespace AccountEmployeeDashboardTableAdapters
+    Partial Class AccountEmployeeDashboardTableAdapter
+
+    End Class
+End Namespace

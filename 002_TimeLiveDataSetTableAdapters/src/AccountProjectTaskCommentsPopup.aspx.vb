@@ -1,0 +1,9 @@
+Partial Public Class Employee_AccountProjectTaskCommentsPopup
+    Inherits System.Web.UI.Page
+
+    ''' <summary>
+    ''' Being a Date, it holds Date.MinValue until assigned.
+    ''' </summary>
+    Private StartDate As Date
+
+End Class

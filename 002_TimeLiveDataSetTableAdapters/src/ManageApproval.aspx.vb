@@ -1,0 +1,4 @@
+Partial Public Class Employee_ManageApproval
+    Inherits System.Web.UI.Page
+
+End Class

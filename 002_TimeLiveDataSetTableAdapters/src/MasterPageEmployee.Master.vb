@@ -1,0 +1,4 @@
+Partial Class MasterPageEmployee
+    Inherits System.Web.UI.MasterPage
+
+End Class

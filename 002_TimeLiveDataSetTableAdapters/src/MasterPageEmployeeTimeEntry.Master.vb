@@ -1,0 +1,4 @@
+Partial Public Class MasterPageEmployeeTimeEntry
+    Inherits System.Web.UI.MasterPage
+
+End Class

@@ -1,0 +1,5 @@
+Partial Public Class MasterPageWithoutLeftNavigation
+    Inherits System.Web.UI.MasterPage
+
+
+End Class

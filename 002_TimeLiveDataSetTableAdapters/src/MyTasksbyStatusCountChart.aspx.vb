@@ -1,0 +1,4 @@
+Partial Public Class Employee_MyTasksbyStatusCountChart
+    Inherits System.Web.UI.Page
+
+End Class

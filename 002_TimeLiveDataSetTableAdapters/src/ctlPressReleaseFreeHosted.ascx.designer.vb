@@ -1,0 +1,2 @@
+Partial Public Class Home_Controls_ctlPressReleaseFreeHosted
+End Class

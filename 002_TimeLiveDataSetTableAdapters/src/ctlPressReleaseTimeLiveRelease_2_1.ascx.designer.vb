@@ -1,0 +1,2 @@
+Partial Public Class Home_Controls_ctlPressReleaseTimeLiveRelease_2_1
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class AccountAdmin_AccountCustomField
+    Inherits System.Web.UI.Page
+
+End Class

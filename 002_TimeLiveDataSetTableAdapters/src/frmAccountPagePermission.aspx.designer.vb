@@ -1,0 +1,29 @@
+Partial Public Class AccountAdmin_AccountPagePermission
+
+    '''<summary>
+    '''Steuerelement CtlAccountPagePermissionList1.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Modifizieren verschieben Sie die Felddeklaration aus der Designer-Datei in die Code-Behind-Datei.
+    '''</remarks>
+    Protected WithEvents CtlAccountPagePermissionList1 As Global.AccountAdmin_Controls_ctlAccountPagePermissionList
+
+    '''<summary>
+    '''Die Eigenschaft Profile ist ein DefaultProfile, das vom ProfileCommon-Objekt abgeleitet wird.
+    '''</summary>
+    Protected ReadOnly Property Profile() As System.Web.Profile.DefaultProfile
+        Get
+            Return CType(CType(Me.Context, System.Web.HttpContext).Profile, System.Web.Profile.DefaultProfile)
+        End Get
+    End Property
+
+    '''<summary>
+    '''Die Eigenschaft ApplicationInstance liefert die Anwendungsinstanz als Global_asax.
+    '''</summary>
+    Protected ReadOnly Property ApplicationInstance() As Global.ASP.global_asax
+        Get
+            Return CType(CType(Me.Context, System.Web.HttpContext).ApplicationInstance, Global.ASP.global_asax)
+        End Get
+    End Property
+End Class

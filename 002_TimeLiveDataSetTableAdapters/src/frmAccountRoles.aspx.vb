@@ -1,0 +1,4 @@
+Partial Public Class AccountAdmin_Controls_frmAccountRoles
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,11 +1,8 @@
-Namespace DrateRa.TimeLiveWeb
 Partial Public Class dsReportDesign
     Inherits Global.System.Data.DataSet
     
     Partial Public Class vueSystemReportDataSourceFieldRow
         Inherits Global.System.Data.DataRow
-        
-        Private tablevueSystemReportDataSourceField As vueSystemReportDataSourceFieldDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -467,7 +464,7 @@ Partial Public Class dsReportDesign
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AccountReportRow() As DrateRa.TimeLiveWeb.dsReportDesign.AccountReportRow
+        Public Property AccountReportRow() As AccountReportRow
             Get
                 Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_AccountReportColumn_AccountReport")),AccountReportRow)
             End Get
@@ -519,8 +516,6 @@ Partial Public Class dsReportDesign
     Partial Public Class AccountReportDataSourceMappingRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAccountReportDataSourceMapping As AccountReportDataSourceMappingDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -542,4 +537,3 @@ Partial Public Class dsReportDesign
     End Class
     
 End Class
-End Namespace

@@ -6,16 +6,19 @@
 #   ./run.sh serve   build, start, and keep serving until Ctrl-C (for a person: http://127.0.0.1:$PORT/)
 #   ./run.sh test    build, start, run the tests, stop; prints "N passed, N failed"
 # Settings (environment): PORT (web, 8080), FCGI_PORT (9000), RUN_DIR (/tmp/timelive-run).
-# The database port is the one in the site's web.config (LiveConnectionString).
+# The database is the SQL Server stand-in of stubs/SqlServer, on the port that the site's web.config names
+# (LiveConnectionString), loaded with the schema script App_Data/TimeLive.sql at each start.
 set -u
 ROOT=$(cd "$(dirname "$0")" && pwd)
 SITE=$ROOT/002_TimeLiveDataSetTableAdapters/src
 PORT=${PORT:-8080}
 FCGI_PORT=${FCGI_PORT:-9000}
 RUN=${RUN_DIR:-/tmp/timelive-run}
+DB_PORT=$(sed -n 's/.*name="LiveConnectionString".*Data Source=127.0.0.1,\([0-9]*\);.*/\1/p' "$SITE/web.config")
 export MONO_IOMAP=all
 
 build() {
+    dotnet build "$ROOT/stubs/SqlServer/SqlServer.csproj" -c Release -nologo -v q || return 1
     dotnet build "$SITE/App.vbproj" -nologo -v q || return 1
     dotnet build "$ROOT/tests/TimeLive.Tests/TimeLive.Tests.vbproj" -nologo -v q || return 1
 }
@@ -31,6 +34,10 @@ wait_port() { # host port seconds
 start() {
     stop >/dev/null 2>&1
     mkdir -p "$RUN"
+    dotnet "$ROOT/stubs/SqlServer/bin/Release/net10.0/SqlServerStandIn.dll" --port "$DB_PORT" --db :memory: \
+        --script "$SITE/App_Data/TimeLive.sql" >"$RUN/sqlserver.log" 2>&1 &
+    echo $! >"$RUN/sqlserver.pid"
+    wait_port 127.0.0.1 "$DB_PORT" 60 || { cat "$RUN/sqlserver.log"; return 1; }
     fastcgi-mono-server4 /applications=/:"$SITE"/ /socket=tcp:127.0.0.1:"$FCGI_PORT" \
         >"$RUN/fastcgi.log" 2>&1 &
     echo $! >"$RUN/fastcgi.pid"
@@ -43,7 +50,7 @@ start() {
 
 stop() {
     [ -f "$RUN/nginx.pid" ] && kill "$(cat "$RUN/nginx.pid")" 2>/dev/null
-    for p in fastcgi; do
+    for p in fastcgi sqlserver; do
         [ -f "$RUN/$p.pid" ] && kill "$(cat "$RUN/$p.pid")" 2>/dev/null && rm -f "$RUN/$p.pid"
     done
     return 0

@@ -1,0 +1,21 @@
+Partial Public Class AccountAdmin_Controls_ctlPayPeriodList
+    Inherits System.Web.UI.UserControl
+
+    Protected WithEvents ObjectDataSource1 As Global.System.Web.UI.WebControls.ObjectDataSource
+
+    Protected Sub ObjectDataSource1_Inserting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Inserting
+        DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters)
+        e.InputParameters("AccountTimesheetPeriodTypeId") = System.Guid.NewGuid
+        e.InputParameters("CreatedOn") = Now
+        e.InputParameters("ModifiedOn") = Now
+        ' These come from the form as text; the adapter's parameters are Nullable(Of Short).
+        For Each Name As String In New String() {"SystemInitialDaysOfThePeriodId", "InitialDayOfTheMonth"}
+            If TypeOf e.InputParameters(Name) Is String Then e.InputParameters(Name) = CShort(e.InputParameters(Name))
+        Next
+    End Sub
+
+    Protected Sub ObjectDataSource1_Updating(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Updating
+        DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters)
+        e.InputParameters("ModifiedOn") = Now
+    End Sub
+End Class

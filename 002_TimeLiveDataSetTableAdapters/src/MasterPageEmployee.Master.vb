@@ -1,4 +1,4 @@
 Partial Class MasterPageEmployee
-    Inherits System.Web.UI.MasterPage
+    Inherits MasterPageEmployeeBase
 
 End Class

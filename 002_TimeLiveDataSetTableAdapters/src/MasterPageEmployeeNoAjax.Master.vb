@@ -16,8 +16,10 @@ Public Class MasterPageEmployeeNoAjax
         ' culture.
         If System.Web.HttpContext.Current.Session.IsNewSession Then
             System.Web.Security.FormsAuthentication.SignOut()
-            ' This does not end the request, so the permission check below still runs.
+            ' This does not end the request; returning skips the permission check, which would send the
+            ' browser on to NoPermission instead.
             System.Web.Security.FormsAuthentication.RedirectToLoginPage()
+            Return
         End If
 
         'Check Page Permission

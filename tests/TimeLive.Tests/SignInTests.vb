@@ -1,0 +1,62 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' Sign-up, sign-in and the page guard of the masters.
+''' </summary>
+Public Class SignInTests
+    <Fact>
+    Public Sub SignUpThenSignInReachesTheEmployeeHome()
+        Dim site As New Site()
+        Dim response = site.SignIn(site.SignUp(), "secret")
+        Assert.Equal("/Employee/Default.aspx", Site.PageOf(response))
+        Assert.Contains("Welcome to TimeLive.", Site.Body(response))
+        Assert.Contains("Sign out", Site.Body(response))
+    End Sub
+
+    <Fact>
+    Public Sub AWrongPasswordIsRefused()
+        Dim site As New Site()
+        Dim response = site.SignIn(site.SignUp(), "not the password")
+        Assert.Equal("/Default.aspx", Site.PageOf(response))
+        Assert.Contains("The user name or password is not correct.", Site.Body(response))
+        Assert.StartsWith("/Default.aspx", Site.PageOf(New Site().Get("Employee/Default.aspx")))
+    End Sub
+
+    <Fact>
+    Public Sub ANewSessionOnAGuardedPageGoesToTheLoginPage()
+        Dim response = New Site().Get("Employee/Default.aspx")
+        Assert.Equal("/Default.aspx?ReturnUrl=%2fEmployee%2fDefault.aspx", Site.PageOf(response))
+        Assert.Contains("btnLogin", Site.Body(response))
+    End Sub
+
+    ''' <summary>
+    ''' A user of the account's Employee role opens the administration home, which only Administrators may open. The
+    ''' user is the signed-up administrator moved to that role in the database, as an administrator would on the
+    ''' employees screen.
+    ''' </summary>
+    <Fact>
+    Public Sub APageWithoutRightsGoesToNoPermission()
+        Dim site As New Site()
+        Dim username = site.SignUp()
+        Using connection As New SqlConnection(DatabaseConnectionString)
+            connection.Open()
+            Dim command As New SqlCommand("UPDATE AccountEmployee SET AccountRoleId = (SELECT AccountRoleId FROM AccountRole WHERE AccountRole.AccountId = AccountEmployee.AccountId AND MasterAccountRoleId = 4) WHERE Username = @Username", connection)
+            command.Parameters.AddWithValue("@Username", username)
+            Assert.Equal(1, command.ExecuteNonQuery())
+        End Using
+        site.SignIn(username, "secret")
+        Dim response = site.Get("AccountAdmin/Default.aspx")
+        Assert.Equal("/Employee/NoPermission.aspx", Site.PageOf(response))
+        Assert.Contains("Your role has no permission to open that page.", Site.Body(response))
+    End Sub
+
+    ''' <summary>
+    ''' The database of the running site (DB_CONNECTION; by default the stand-in that web.config names).
+    ''' </summary>
+    Private Shared ReadOnly Property DatabaseConnectionString As String
+        Get
+            Dim connection = Environment.GetEnvironmentVariable("DB_CONNECTION")
+            Return If(String.IsNullOrEmpty(connection), "Data Source=127.0.0.1,14330;Initial Catalog=TimeLive;User ID=sa;Password=sa", connection)
+        End Get
+    End Property
+End Class

@@ -45,7 +45,7 @@ Public Class SignInTests
             Assert.Equal(1, command.ExecuteNonQuery())
         End Using
         site.SignIn(username, "secret")
-        Dim response = site.Get("AccountAdmin/Default.aspx")
+        Dim response = site.Get("AccountAdmin/AccountTaxZone.aspx")
         Assert.Equal("/Employee/NoPermission.aspx", Site.PageOf(response))
         Assert.Contains("Your role has no permission to open that page.", Site.Body(response))
     End Sub

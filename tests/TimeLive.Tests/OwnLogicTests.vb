@@ -1,0 +1,200 @@
+Imports System.Data.SqlClient
+Imports System.Text.RegularExpressions
+
+''' <summary>
+''' The pages and controls with their own logic, used as a browser would: each test signs up a new account
+''' and works in it. Rows that no screen of the program creates (projects, tasks) are put in the database
+''' directly.
+''' </summary>
+Public Class OwnLogicTests
+    ''' <summary>
+    ''' The pages proposed to host the controls that no page of the program holds yet; their tests are skipped
+    ''' until those pages exist.
+    ''' </summary>
+    Private Const EmployeeProjectPage As String = "AccountAdmin/AccountEmployeeProjects.aspx"
+    Private Const OverdueChartPage As String = "Employee/MyOverDueChart.aspx"
+    Private Const FilterPage As String = "Reports/ReportFilters.aspx"
+    Private Const NoHost As String = "No page of the program hosts this control yet."
+
+    <Fact>
+    Public Sub FeatureSelectionIsKeptAndLandsOnAdminHome()
+        Dim site = SignedIn()
+        Dim page = site.Get("Employee/DemoFeatureSelection.aspx?IsAdmin=1")
+        Dim done = PostBack(site, page, New Dictionary(Of String, String) From {
+            {"chkTimesheet", Nothing}, {"chkExpense", Nothing}, {"chkTimeOff", Nothing}, {"chkBilling", Nothing},
+            {"chkProject", "on"}, {"chkAttendance", "on"}, {"btnST", "Save"}})
+        Assert.Equal(HttpStatusCode.OK, done.StatusCode)
+        Assert.Equal("/AccountAdmin/AdminMain.aspx", Site.PageOf(done))
+
+        Dim again = Site.Body(site.Get("Employee/DemoFeatureSelection.aspx?IsAdmin=1"))
+        Assert.Matches("id=""chkProject""[^>]*checked", again)
+        Assert.DoesNotMatch("id=""chkTimesheet""[^>]*checked", again)
+    End Sub
+
+    <Fact(Skip:=NoHost)>
+    Public Sub TickingAndUntickingAProjectAddsAndRemovesItsRow()
+        Dim user As String = Nothing
+        Dim site = SignedIn(user)
+        Dim account = Db.Account(user)
+        Dim kept = Db.Project(account, "Kept")
+        Dim dropped = Db.Project(account, "Dropped")
+        Db.Run("INSERT INTO AccountProjectEmployee (AccountId, AccountProjectId, AccountEmployeeId) VALUES (@p0, @p1, @p2)", account.AccountId, dropped, account.EmployeeId)
+        Dim url = EmployeeProjectPage & "?AccountEmployeeId=" & account.EmployeeId
+        Dim page = site.Get(url)
+        Dim html = Site.Body(page)
+        Dim box = Function(project As String) Regex.Match(html, "name=""([^""]+chkSelect)""[^>]*>(?:(?!<tr).)*?" & project, RegexOptions.Singleline).Groups(1).Value
+        PostBack(site, page, New Dictionary(Of String, String) From {
+            {box("Kept"), "on"}, {box("Dropped"), Nothing}, {Field(html, "Update"), "Update"}})
+
+        Dim assigned = "SELECT COUNT(*) FROM AccountProjectEmployee WHERE AccountProjectId = @p0 AND AccountEmployeeId = @p1"
+        Assert.Equal(1, CInt(Db.Run(assigned, kept, account.EmployeeId)))
+        Assert.Equal(0, CInt(Db.Run(assigned, dropped, account.EmployeeId)))
+    End Sub
+
+    <Fact>
+    Public Sub CompletedPercentChartShowsOpenTasksOrTheMessage()
+        Dim user As String = Nothing
+        Dim site = SignedIn(user)
+        Dim none = Site.Body(site.Get("Employee/ProjectTaskByCompletedPercentChart.aspx"))
+        Assert.Contains("None of your open tasks has any completed percent yet.", none)
+
+        Dim account = Db.Account(user)
+        Dim project = Db.Project(account, "Chart")
+        Db.Task(account, project, "Draft", 40, "2070-01-01")
+        Db.Task(account, project, "Review", 10, "2070-01-01")
+        Dim chart = Site.Body(site.Get("Employee/ProjectTaskByCompletedPercentChart.aspx"))
+        Assert.Contains("<td>Draft</td><td>40</td>", chart)
+        Assert.Contains("<td>Review</td><td>10</td>", chart)
+        Assert.DoesNotContain("None of your open tasks", chart)
+    End Sub
+
+    <Fact(Skip:=NoHost)>
+    Public Sub ChartTypeSwitchChangesSeriesTypeAndLegend()
+        Dim user As String = Nothing
+        Dim site = SignedIn(user)
+        Dim account = Db.Account(user)
+        Db.Task(account, Db.Project(account, "Late"), "Overdue", 0, "2020-01-01")
+        Dim page = site.Get(OverdueChartPage)
+        Dim column = Site.Body(page)
+        Assert.Contains("<th>Column</th>", column)
+        Assert.DoesNotContain("<td>Late (1)</td>", column)
+
+        Dim pie = Site.Body(PostBack(site, page, New Dictionary(Of String, String) From {
+            {"__EVENTTARGET", Field(column, "DropDownList1")}, {Field(column, "DropDownList1"), "Pie"}}))
+        Assert.Contains("<th>Pie</th>", pie)
+        Assert.Contains("<td>Late (1)</td>", pie)
+    End Sub
+
+    <Fact>
+    Public Sub PreferencesSave()
+        Dim site = SignedIn()
+        Dim page = site.Get("AccountAdmin/AccountPreferences.aspx")
+        Dim html = Site.Body(page)
+        Dim saved = Site.Body(PostBack(site, page, New Dictionary(Of String, String) From {
+            {Field(html, "CurrencySymbol"), "EUR"}, {Field(html, "PageSize"), "35"}, {Field(html, "UpdateButton"), "Save"}}))
+        Assert.Contains("<td>EUR</td>", saved)
+
+        Dim again = Site.Body(site.Get("AccountAdmin/AccountPreferences.aspx"))
+        Assert.Matches("value=""EUR""[^>]*CurrencySymbol", again)
+        Assert.Matches("value=""35""[^>]*PageSize", again)
+    End Sub
+
+    <Fact(Skip:=NoHost)>
+    Public Sub FilterRaisesFilterClickWithTheChosenValues()
+        ' The host page shows what FilterClick carried; here the choices survive the click without an error
+        ' ("All" is -1 for the active status, 0 for the lists).
+        Dim site = SignedIn()
+        Dim page = site.Get(FilterPage)
+        Dim html = Site.Body(page)
+        Dim shown = PostBack(site, page, New Dictionary(Of String, String) From {
+            {Field(html, "ddlActiveStatus"), "0"}, {Field(html, "btnShow"), "Show"}})
+        Assert.Equal(HttpStatusCode.OK, shown.StatusCode)
+        Assert.Matches("ddlActiveStatus""(?:(?!</select>).)*selected=""selected"" value=""0""", Regex.Replace(Site.Body(shown), "\s+", " "))
+    End Sub
+
+    ''' <summary>A new account's administrator, signed in; userName is theirs.</summary>
+    Private Shared Function SignedIn(Optional ByRef userName As String = Nothing) As Site
+        Dim site As New Site()
+        userName = site.SignUp()
+        site.SignIn(userName, "secret")
+        Return site
+    End Function
+
+    ''' <summary>The name of the form field whose name ends with "$" &amp; id (or is id).</summary>
+    Private Shared Function Field(html As String, id As String) As String
+        Return Regex.Match(html, "name=""((?:[^""]*\$)?" & Regex.Escape(id) & ")""").Groups(1).Value
+    End Function
+
+    ''' <summary>
+    ''' Posts the page's form back as a browser would: its hidden fields, text boxes, ticked boxes and
+    ''' selected options, changed by <paramref name="changes"/> (Nothing leaves a field out, as an unticked box).
+    ''' </summary>
+    Private Shared Function PostBack(site As Site, page As HttpResponseMessage, changes As Dictionary(Of String, String)) As HttpResponseMessage
+        Dim html = Site.Body(page)
+        Dim fields As New Dictionary(Of String, String)
+        For Each input As Match In Regex.Matches(html, "<input[^>]*>")
+            Dim tag = input.Value
+            Dim name = Regex.Match(tag, "name=""([^""]*)""").Groups(1).Value
+            Dim type = Regex.Match(tag, "type=""([^""]*)""").Groups(1).Value
+            If name = "" OrElse type = "submit" OrElse (type = "checkbox" AndAlso Not tag.Contains("checked")) Then Continue For
+            fields(name) = WebUtility.HtmlDecode(Regex.Match(tag, "value=""([^""]*)""").Groups(1).Value)
+            If type = "checkbox" AndAlso Not tag.Contains("value=") Then fields(name) = "on"
+        Next
+        For Each selectTag As Match In Regex.Matches(html, "<select name=""([^""]*)""(.*?)</select>", RegexOptions.Singleline)
+            Dim chosen = Regex.Match(selectTag.Groups(2).Value, "selected=""selected"" value=""([^""]*)""")
+            If chosen.Success Then fields(selectTag.Groups(1).Value) = WebUtility.HtmlDecode(chosen.Groups(1).Value)
+        Next
+        For Each change In changes
+            If change.Value Is Nothing Then fields.Remove(change.Key) Else fields(change.Key) = change.Value
+        Next
+        Dim action = WebUtility.HtmlDecode(Regex.Match(html, "<form[^>]*action=""([^""]*)""").Groups(1).Value)
+        Return site.Client.PostAsync(New Uri(page.RequestMessage.RequestUri, action), New FormUrlEncodedContent(fields)).Result
+    End Function
+
+    ''' <summary>The database of the running site.</summary>
+    Private Class Db
+        Public Class Ids
+            Public AccountId As Integer
+            Public EmployeeId As Integer
+            Public ClientId As Integer
+        End Class
+
+        ''' <summary>DB_CONNECTION; by default the stand-in that web.config names.</summary>
+        Shared Function ConnectionString() As String
+            Dim connection = Environment.GetEnvironmentVariable("DB_CONNECTION")
+            Return If(String.IsNullOrEmpty(connection), "Data Source=127.0.0.1,14330;Initial Catalog=TimeLive;User ID=sa;Password=sa", connection)
+        End Function
+
+        ''' <summary>Runs the SQL with @p0, @p1... and gives the first value of its result.</summary>
+        Shared Function Run(sql As String, ParamArray values() As Object) As Object
+            Using connection As New SqlConnection(ConnectionString())
+                connection.Open()
+                Dim command As New SqlCommand(sql, connection)
+                For i = 0 To values.Length - 1
+                    command.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Return command.ExecuteScalar()
+            End Using
+        End Function
+
+        ''' <summary>The signed-in user's account and employee, and a client to put projects under.</summary>
+        Shared Function Account(userName As String) As Ids
+            Dim ids As New Ids With {.EmployeeId = CInt(Run("SELECT AccountEmployeeId FROM AccountEmployee WHERE Username = @p0", userName))}
+            ids.AccountId = CInt(Run("SELECT AccountId FROM AccountEmployee WHERE AccountEmployeeId = @p0", ids.EmployeeId))
+            ids.ClientId = CInt(Run("INSERT INTO AccountParty (AccountId, PartyTypeId, PartyName, PartyNick) VALUES (@p0, 1, 'Client', 'C'); SELECT SCOPE_IDENTITY()", ids.AccountId))
+            Return ids
+        End Function
+
+        Shared Function Project(ids As Ids, name As String) As Integer
+            Return CInt(Run("INSERT INTO AccountProject (AccountId, ProjectName, ProjectDescription, ProjectCode, AccountClientId, ProjectManagerEmployeeId, ProjectStatusId, IsActive, IsTemplate, IsDisabled, IsDeleted) " &
+                            "VALUES (@p0, @p1, @p1, @p1, @p2, @p3, 0, 1, 0, 0, 0); SELECT SCOPE_IDENTITY()", ids.AccountId, name, ids.ClientId, ids.EmployeeId))
+        End Function
+
+        ''' <summary>An open task of the project, assigned to the signed-in employee.</summary>
+        Shared Sub Task(ids As Ids, project As Integer, name As String, completedPercent As Integer, deadline As String)
+            Dim task = Run("INSERT INTO AccountProjectTask (AccountProjectId, TaskName, TaskDescription, AccountTaskTypeId, AccountPriorityId, AccountProjectMilestoneId, DeadlineDate, CompletedPercent, Completed, IsDisabled, IsParentTask, IsForAllEmployees) " &
+                           "VALUES (@p0, @p1, @p1, 0, 0, 0, @p2, @p3, 0, 0, 0, 0); SELECT SCOPE_IDENTITY()", project, name, Date.Parse(deadline, Globalization.CultureInfo.InvariantCulture), completedPercent)
+            Run("INSERT INTO AccountProjectTaskEmployee (AccountProjectTaskId, AccountEmployeeId) VALUES (@p0, @p1)", task, ids.EmployeeId)
+        End Sub
+    End Class
+End Class

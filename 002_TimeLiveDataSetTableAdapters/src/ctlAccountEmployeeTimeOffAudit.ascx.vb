@@ -1,0 +1,4 @@
+Partial Public Class Employee_Controls_ctlAccountEmployeeTimeOffAudit
+    Inherits System.Web.UI.UserControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class Employee_Controls_ctlAccountProjectTaskByDuration
+    Inherits System.Web.UI.UserControl
+
+End Class

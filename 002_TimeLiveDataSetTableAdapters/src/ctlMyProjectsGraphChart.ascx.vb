@@ -1,0 +1,4 @@
+Partial Public Class Employee_ctlMyProjectsGraphChart
+    Inherits System.Web.UI.UserControl
+
+End Class

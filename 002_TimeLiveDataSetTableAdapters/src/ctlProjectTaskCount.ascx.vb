@@ -1,0 +1,4 @@
+Partial Public Class Employee_Controls_ctlProjectTaskCount
+    Inherits System.Web.UI.UserControl
+
+End Class

@@ -5,5 +5,7 @@ Public Class HostTests
         Dim html = Site.Body(response)
         Assert.Equal(HttpStatusCode.OK, response.StatusCode)
         Assert.Contains("id=""form1""", html)
+        ' Global's start hands App_Browsers' page adapter to the host: the page state stays in the session.
+        Assert.Contains("name=""__SESSIONVIEWSTATE""", html)
     End Sub
 End Class

@@ -37,6 +37,7 @@ Public Class [Global]
     ''' </summary>
     Sub Application_Start(ByVal sender As Object, ByVal e As EventArgs)
         ' Fires when the application is started
+        System.Web.Configuration.HttpCapabilitiesBase.BrowserCapabilitiesProvider = New Global.TimeLive.PageStateAdapter.BrowserCapabilitiesProvider()
     End Sub
 
     Sub Session_Start(ByVal sender As Object, ByVal e As EventArgs)

@@ -17,6 +17,7 @@ Public Class Site
     Public Sub New()
         Dim handler As New HttpClientHandler() With {.CookieContainer = New CookieContainer(), .AllowAutoRedirect = True}
         Client = New HttpClient(handler) With {.BaseAddress = New Uri(BaseUrl), .Timeout = TimeSpan.FromSeconds(120)}
+        Client.DefaultRequestHeaders.UserAgent.ParseAdd("Mozilla/5.0 (X11; Linux x86_64)")
     End Sub
 
     Public Function [Get](path As String) As HttpResponseMessage

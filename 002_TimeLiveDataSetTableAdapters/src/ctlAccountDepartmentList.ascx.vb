@@ -1,0 +1,14 @@
+Partial Public Class Controls_ctlAccountDepartmentList
+    Inherits System.Web.UI.UserControl
+
+    Protected WithEvents ObjectDataSource1 As Global.System.Web.UI.WebControls.ObjectDataSource
+
+    Protected Sub ObjectDataSource1_Inserting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Inserting
+        e.InputParameters("CreatedOn") = Now
+        e.InputParameters("ModifiedOn") = Now
+    End Sub
+
+    Protected Sub ObjectDataSource1_Updating(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Updating
+        e.InputParameters("ModifiedOn") = Now
+    End Sub
+End Class

@@ -87,6 +87,7 @@ sealed class Translator
         seq = Functions(seq);
         Top(seq);
         Bits(seq);
+        ParamNumbers(seq);
         seq = Chains(seq);
         seq = Joins(seq);
         return seq;
@@ -242,6 +243,16 @@ sealed class Translator
             bool right = i + 2 < seq.Count && Cmp(seq[i + 1]) && seq[i + 2].K != K.Param && seq[i + 2].K != K.Str;
             if (left || right) seq[i] = new N(K.Num, x.T.Equals("true", StringComparison.OrdinalIgnoreCase) ? "1" : "0");
         }
+    }
+
+    // ------------------------------------------------------------ a parameter compared with a number: T-SQL converts a string parameter to a number
+    static void ParamNumbers(List<N> seq)
+    {
+        static bool Cmp(N n) => n.K == K.Op && n.T is "=" or "<>" or "!=" or "<" or ">" or "<=" or ">=";
+        static bool Num(List<N> s, int i) => i < s.Count && (s[i].K == K.Num || (s[i].IsOp("-") && i + 1 < s.Count && s[i + 1].K == K.Num));
+        for (int i = 0; i < seq.Count; i++)
+            if (seq[i].K == K.Param && !seq[i].T.StartsWith("@@") && ((i + 2 < seq.Count && Cmp(seq[i + 1]) && Num(seq, i + 2)) || (i >= 2 && Cmp(seq[i - 1]) && seq[i - 2].K == K.Num)))
+                seq[i] = new N(K.Raw, "CAST(" + Sql.Emit(new List<N> { seq[i] }) + " AS NUMERIC)");
     }
 
     // ------------------------------------------------------------ + and - : concatenation, date arithmetic, numbers

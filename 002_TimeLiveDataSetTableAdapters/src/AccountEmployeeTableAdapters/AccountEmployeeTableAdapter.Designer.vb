@@ -1921,8 +1921,14 @@ Namespace AccountEmployeeTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, false)>  _
-        Public Overloads Overridable Function InsertEmployee() As Integer
+        Public Overloads Overridable Function InsertEmployee(ByVal Password As String, ByVal FirstName As String, ByVal LastName As String, ByVal MiddleName As String, ByVal EMailAddress As String, ByVal AccountId As Integer, ByVal AccountDepartmentId As Global.System.Nullable(Of Integer), ByVal AccountRoleId As Integer, ByVal AddressLine1 As String, ByVal AddressLine2 As String, ByVal City As String, ByVal Zip As String, ByVal CountryId As Global.System.Nullable(Of Short), ByVal HomePhoneNo As String, ByVal WorkPhoneNo As String, ByVal MobilePhoneNo As String, ByVal BillingRateCurrencyId As Global.System.Nullable(Of Integer), ByVal StartDate As Global.System.Nullable(Of Date), ByVal StatusId As Global.System.Nullable(Of Integer), ByVal IsDeleted As Boolean, ByVal IsDisabled As Global.System.Nullable(Of Boolean), ByVal Login As String, ByVal Prefix As String, ByVal CreatedOn As Date, ByVal CreatedByEmployeeId As Integer, ByVal ModifiedOn As Date, ByVal ModifiedByEmployeeId As Integer, ByVal AccountLocationId As Global.System.Nullable(Of Integer), ByVal BillingTypeId As Global.System.Nullable(Of Integer), ByVal TimeZoneId As Global.System.Nullable(Of Byte)) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(15)
+            ' The command's parameters, in the order of its VALUES list, were never declared.
+            Dim values() As Object = {Password, FirstName, LastName, MiddleName, EMailAddress, AccountId, AccountDepartmentId, AccountRoleId, AddressLine1, AddressLine2, City, Zip, CountryId, HomePhoneNo, WorkPhoneNo, MobilePhoneNo, BillingRateCurrencyId, StartDate, StatusId, IsDeleted, IsDisabled, Login, Prefix, CreatedOn, CreatedByEmployeeId, ModifiedOn, ModifiedByEmployeeId, AccountLocationId, BillingTypeId, TimeZoneId}
+            command.Parameters.Clear()
+            For Each name As Global.System.Text.RegularExpressions.Match In Global.System.Text.RegularExpressions.Regex.Matches(command.CommandText, "@\w+")
+                command.Parameters.AddWithValue(name.Value, If(values(command.Parameters.Count), Global.System.DBNull.Value))
+            Next
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then

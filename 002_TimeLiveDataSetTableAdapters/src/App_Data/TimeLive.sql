@@ -1007,7 +1007,7 @@ CREATE TABLE AccountProject (
   CustomField14 nvarchar(2000) NULL,
   CustomField15 nvarchar(2000) NULL,
   ProjectPrefix nvarchar(255) NULL,
-  AccountMilestoneId int NULL,
+  AccountMilestoneId int NULL DEFAULT 0,
   IsActive bit NULL DEFAULT 0,
   AccountPriorityId int NULL
 )
@@ -1076,9 +1076,9 @@ CREATE TABLE AccountProjectTask (
   Completed bit NOT NULL DEFAULT 0,
   IsParentTask bit NULL DEFAULT 0,
   IsForAllEmployees bit NULL DEFAULT 0,
-  AccountPriorityId int NULL,
+  AccountPriorityId int NULL DEFAULT 0,
   TaskStatusId int NULL,
-  AccountProjectMilestoneId bigint NULL,
+  AccountProjectMilestoneId bigint NULL DEFAULT 0,
   IsReOpen bit NOT NULL DEFAULT 0,
   CreatedOn datetime NULL DEFAULT GETDATE(),
   CreatedByEmployeeId int NULL,

@@ -14,7 +14,7 @@ Namespace TimeLiveDataSetTableAdapters
             If AccountId <> -1 Then
                 strSql = strSql & "(AccountId = " & AccountId & ") And "
             End If
-            strSql = strSql & "(IsTemplate = 0) AND "
+            strSql = strSql & "(IsTemplate = " & If(IsTemplate, 1, 0) & ") AND "
 
             ' When Completed is True, completed and open projects are both returned.
             If Completed = False Then
@@ -90,9 +90,9 @@ Namespace TimeLiveDataSetTableAdapters
             Dim strSql As String = "Select * from AccountProject "
             strSql = strSql & "WHERE "
             If AccountId <> -1 Then
-                strSql = strSql & "(AccountId = " & AccountId & ") "
+                strSql = strSql & "(AccountId = " & AccountId & ") AND "
             End If
-            strSql = strSql & "AND (IsDeleted <> 1 OR IsDeleted Is NULL) AND (IsDisabled <> 1) "
+            strSql = strSql & "(IsDeleted <> 1 OR IsDeleted Is NULL) AND (IsDisabled <> 1) "
             strSql = strSql & "ORDER BY ProjectName"
 
             Me.Adapter.SelectCommand.CommandText = strSql

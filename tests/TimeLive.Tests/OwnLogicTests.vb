@@ -1,5 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.Text.RegularExpressions
+Imports System.Web.UI.DataVisualization.Charting
+Imports System.Web.UI.WebControls
 
 ''' <summary>
 ''' The pages and controls with their own logic, used as a browser would: each test signs up a new account
@@ -12,8 +14,6 @@ Public Class OwnLogicTests
     ''' until those pages exist.
     ''' </summary>
     Private Const EmployeeProjectPage As String = "AccountAdmin/AccountEmployeeProjects.aspx"
-    Private Const OverdueChartPage As String = "Employee/MyOverDueChart.aspx"
-    Private Const FilterPage As String = "Reports/ReportFilters.aspx"
     Private Const NoHost As String = "No page of the program hosts this control yet."
 
     <Fact>
@@ -68,21 +68,28 @@ Public Class OwnLogicTests
         Assert.DoesNotContain("None of your open tasks", chart)
     End Sub
 
-    <Fact(Skip:=NoHost)>
+    ''' <summary>
+    ''' No page holds the overdue chart: its own code runs on controls as its markup declares them.
+    ''' </summary>
+    <Fact>
     Public Sub ChartTypeSwitchChangesSeriesTypeAndLegend()
-        Dim user As String = Nothing
-        Dim site = SignedIn(user)
-        Dim account = Db.Account(user)
-        Db.Task(account, Db.Project(account, "Late"), "Overdue", 0, "2020-01-01")
-        Dim page = site.Get(OverdueChartPage)
-        Dim column = Site.Body(page)
-        Assert.Contains("<th>Column</th>", column)
-        Assert.DoesNotContain("<td>Late (1)</td>", column)
+        Dim chart As New Chart()
+        chart.Series.Add(New Series() With {.Name = "Default"})
+        chart.Legends.Add(New Legend() With {.Name = "Default"})
+        Dim chartType As New DropDownList()
+        chartType.Items.Add("Column")
+        chartType.Items.Add("Pie")
+        Dim control As New Employee_Controls_ctlMyOverDueGraphChart()
+        Dim fields As New Dictionary(Of String, Object) From {{"Chart1", chart}, {"DropDownList1", chartType}, {"LabelGC", New Label()}}
 
-        Dim pie = Site.Body(PostBack(site, page, New Dictionary(Of String, String) From {
-            {"__EVENTTARGET", Field(column, "DropDownList1")}, {Field(column, "DropDownList1"), "Pie"}}))
-        Assert.Contains("<th>Pie</th>", pie)
-        Assert.Contains("<td>Late (1)</td>", pie)
+        chartType.SelectedValue = "Pie"
+        Run(control, "Page_Load", fields)
+        Assert.Equal(SeriesChartType.Pie, chart.Series("Default").ChartType)
+        Assert.True(chart.Legends(0).Enabled)
+        chartType.SelectedValue = "Column"
+        Run(control, "Page_Load", fields)
+        Assert.Equal(SeriesChartType.Column, chart.Series("Default").ChartType)
+        Assert.False(chart.Legends(0).Enabled)
     End Sub
 
     <Fact>
@@ -99,17 +106,40 @@ Public Class OwnLogicTests
         Assert.Matches("value=""35""[^>]*PageSize", again)
     End Sub
 
-    <Fact(Skip:=NoHost)>
+    ''' <summary>
+    ''' No page holds the report filters: their own code runs on dropdowns as their markup fills them ("All" is -1
+    ''' for the active status, 0 for the lists).
+    ''' </summary>
+    <Fact>
     Public Sub FilterRaisesFilterClickWithTheChosenValues()
-        ' The host page shows what FilterClick carried; here the choices survive the click without an error
-        ' ("All" is -1 for the active status, 0 for the lists).
-        Dim site = SignedIn()
-        Dim page = site.Get(FilterPage)
-        Dim html = Site.Body(page)
-        Dim shown = PostBack(site, page, New Dictionary(Of String, String) From {
-            {Field(html, "ddlActiveStatus"), "0"}, {Field(html, "btnShow"), "Show"}})
-        Assert.Equal(HttpStatusCode.OK, shown.StatusCode)
-        Assert.Matches("ddlActiveStatus""(?:(?!</select>).)*selected=""selected"" value=""0""", Regex.Replace(Site.Body(shown), "\s+", " "))
+        Dim projects As New Reports_ControlsFilter_fltProjectListReport()
+        Dim projectFilter As Object() = Nothing
+        AddHandler projects.FilterClick, Sub(client, active, status) projectFilter = {client, active, status}
+        Run(projects, "btnShow_Click", New Dictionary(Of String, Object) From {
+            {"ddlClientName", Choice("7")}, {"ddlActiveStatus", Choice("-1")}, {"ddlProjectStatus", Choice("0")}})
+        Assert.Equal(New Object() {7, -1, 0}, projectFilter)
+
+        Dim employees As New Reports_ControlsReports_fltEmployeeListReport()
+        Dim employeeFilter As Object() = Nothing
+        AddHandler employees.FilterClick, Sub(location, department, role) employeeFilter = {location, department, role}
+        Run(employees, "Show_Click", New Dictionary(Of String, Object) From {
+            {"ddlLocation", Choice("0")}, {"ddlDepartment", Choice("3")}, {"ddlRole", Choice("2")}})
+        Assert.Equal(New Object() {0, 3, 2}, employeeFilter)
+    End Sub
+
+    Private Shared Function Choice(value As String) As DropDownList
+        Dim list As New DropDownList()
+        list.Items.Add(value)
+        Return list
+    End Function
+
+    ''' <summary>Sets the control's designer fields and calls its handler, as ASP.NET would.</summary>
+    Private Shared Sub Run(control As Object, handler As String, fields As Dictionary(Of String, Object))
+        Const Members = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+        For Each designerField In fields
+            control.GetType().GetProperty(designerField.Key, Members).SetValue(control, designerField.Value)
+        Next
+        control.GetType().GetMethod(handler, Members).Invoke(control, {control, EventArgs.Empty})
     End Sub
 
     ''' <summary>A new account's administrator, signed in; userName is theirs.</summary>

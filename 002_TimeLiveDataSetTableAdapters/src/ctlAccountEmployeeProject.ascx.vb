@@ -80,7 +80,7 @@ Partial Class Employee_Controls_ctlAccountEmployeeProject
 
         Next
         If IsEmployeeUpdate Then
-            Response.Redirect("~/AccountAdmin/AccountEmployees.aspx", False)
+            Response.Redirect("~/AccountAdmin/frmAccountEmployees.aspx", False)
         End If
 
 

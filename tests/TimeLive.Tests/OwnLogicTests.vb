@@ -9,12 +9,8 @@ Imports System.Web.UI.WebControls
 ''' directly.
 ''' </summary>
 Public Class OwnLogicTests
-    ''' <summary>
-    ''' The pages proposed to host the controls that no page of the program holds yet; their tests are skipped
-    ''' until those pages exist.
-    ''' </summary>
-    Private Const EmployeeProjectPage As String = "AccountAdmin/AccountEmployeeProjects.aspx"
-    Private Const NoHost As String = "No page of the program hosts this control yet."
+    ''' <summary>The employees screen, which holds the employee's projects for ?AccountEmployeeId=.</summary>
+    Private Const EmployeeProjectPage As String = "AccountAdmin/frmAccountEmployees.aspx"
 
     <Fact>
     Public Sub FeatureSelectionIsKeptAndLandsOnAdminHome()
@@ -31,7 +27,7 @@ Public Class OwnLogicTests
         Assert.DoesNotMatch("id=""chkTimesheet""[^>]*checked", again)
     End Sub
 
-    <Fact(Skip:=NoHost)>
+    <Fact>
     Public Sub TickingAndUntickingAProjectAddsAndRemovesItsRow()
         Dim user As String = Nothing
         Dim site = SignedIn(user)

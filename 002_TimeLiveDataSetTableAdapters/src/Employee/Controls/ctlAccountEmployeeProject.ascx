@@ -1,10 +1,12 @@
 <%@ Control Language="C#" AutoEventWireup="false" Inherits="Employee_Controls_ctlAccountEmployeeProject" %>
 <%@ Register Assembly="ControlExtenders" Namespace="ControlExtenders" TagPrefix="ce" %>
 <script type="text/javascript">
+    // CheckBoxIDs comes from the control's DataBound; Mono's ScriptManager writes it only on a page that has one,
+    // so without it the row boxes are found by their ID.
     function ChangeAllCheckBoxStates(checkState) {
-        if (typeof CheckBoxIDs == "undefined") return;
-        for (var i = 0; i < CheckBoxIDs.length; i++) {
-            var box = document.getElementById(CheckBoxIDs[i]);
+        var boxes = typeof CheckBoxIDs == "undefined" ? document.querySelectorAll("input[id$='chkSelect']") : CheckBoxIDs;
+        for (var i = 0; i < boxes.length; i++) {
+            var box = typeof boxes[i] == "string" ? document.getElementById(boxes[i]) : boxes[i];
             if (box) box.checked = checkState;
         }
     }

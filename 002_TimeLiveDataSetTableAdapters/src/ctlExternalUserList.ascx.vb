@@ -21,6 +21,8 @@ Partial Public Class AccountAdmin_Controls_ctlExternalUserList
         Row.AccountId = DBUtilities.GetSessionAccountId
         Row.AccountRoleId = New TimeLiveDataSetTableAdapters.AccountRoleTableAdapter().GetAccountRoleForExternalUser(Row.AccountId)(0).AccountRoleId
         Row.EmployeeTypeId = 2
+        ' Signing in reads the employee's country, which is the account's.
+        Row.CountryId = New TimeLiveDataSetTableAdapters.AccountTableAdapter().GetDataByAccountId(Row.AccountId)(0).CountryId
         Row.IsDeleted = False
         Row.IsEmailSend = False
         Row.IsForcePasswordChange = False

@@ -20,7 +20,6 @@ Partial Public Class AccountAdmin_Controls_ctlAccountAttachments
         upload.SaveAs(localPath)
         e.InputParameters("AttachmentName") = System.IO.Path.GetFileName(upload.FileName)
         e.InputParameters("AttachmentLocalPath") = localPath
-        e.InputParameters("CreatedOn") = Now
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetCreatedAndModifiedOn(e.InputParameters)
     End Sub
 End Class

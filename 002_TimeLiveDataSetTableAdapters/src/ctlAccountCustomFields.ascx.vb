@@ -5,13 +5,12 @@ Partial Public Class AccountAdmin_Controls_ctlAccountCustomFields
 
     Protected Sub ObjectDataSource1_Inserting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Inserting
         e.InputParameters("AccountCustomFieldId") = Guid.NewGuid
-        e.InputParameters("CreatedOn") = Now
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetCreatedAndModifiedOn(e.InputParameters)
         SetTypeIds(e)
     End Sub
 
     Protected Sub ObjectDataSource1_Updating(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Updating
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetModifiedOn(e.InputParameters)
         SetTypeIds(e)
     End Sub
 
@@ -22,8 +21,6 @@ Partial Public Class AccountAdmin_Controls_ctlAccountCustomFields
     Private Sub SetTypeIds(ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs)
         e.InputParameters("MasterEntityTypeId") = New Guid(CStr(e.InputParameters("MasterEntityTypeId")))
         e.InputParameters("MasterCustomDataTypeId") = New Guid(CStr(e.InputParameters("MasterCustomDataTypeId")))
-        For Each key As String In New String() {"MaximumLength", "MinimumValue", "MaximumValue"}
-            If CStr(e.InputParameters(key)) = "" Then e.InputParameters(key) = Nothing
-        Next
+        DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters, "MaximumLength", "MinimumValue", "MaximumValue")
     End Sub
 End Class

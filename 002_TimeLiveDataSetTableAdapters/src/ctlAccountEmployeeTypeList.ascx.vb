@@ -6,13 +6,12 @@ Partial Public Class AccountAdmin_Controls_ctlAccountEmployeeTypeList
     Protected Sub ObjectDataSource1_Inserting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Inserting
         DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters)
         e.InputParameters("AccountEmployeeTypeId") = System.Guid.NewGuid
-        e.InputParameters("CreatedOn") = Now
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetCreatedAndModifiedOn(e.InputParameters)
     End Sub
 
     Protected Sub ObjectDataSource1_Updating(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Updating
         DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters)
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetModifiedOn(e.InputParameters)
         ' The kept Guid comes back from the page as text.
         If TypeOf e.InputParameters("MasterEmployeeTypeId") Is String Then e.InputParameters("MasterEmployeeTypeId") = New Guid(CStr(e.InputParameters("MasterEmployeeTypeId")))
         ' The list's query has no IsVendor: the row keeps its own.

@@ -32,8 +32,7 @@ Partial Public Class AccountAdmin_Controls_ctlAccountHolidayTypeDetail
     Protected Sub ObjectDataSource1_Inserting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Inserting
         NewAccountHolidayTypeId = Guid.NewGuid
         e.InputParameters("AccountHolidayTypeId") = NewAccountHolidayTypeId
-        e.InputParameters("CreatedOn") = Now
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetCreatedAndModifiedOn(e.InputParameters)
     End Sub
 
     Protected Sub ObjectDataSource1_Inserted(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceStatusEventArgs) Handles ObjectDataSource1.Inserted
@@ -44,21 +43,20 @@ Partial Public Class AccountAdmin_Controls_ctlAccountHolidayTypeDetail
 
     Protected Sub ObjectDataSource1_Updating(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Updating
         e.InputParameters("MasterHolidayTypeId") = ToGuid(e.InputParameters("MasterHolidayTypeId"))
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetModifiedOn(e.InputParameters)
     End Sub
 
     Protected Sub ObjectDataSource2_Inserting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource2.Inserting
         e.InputParameters("AccountHolidayTypeDetailId") = Guid.NewGuid
         e.InputParameters("AccountHolidayTypeId") = ToGuid(e.InputParameters("AccountHolidayTypeId"))
-        If CStr(e.InputParameters("HolidayDate")) = "" Then e.InputParameters("HolidayDate") = Nothing
-        e.InputParameters("CreatedOn") = Now
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters, "HolidayDate")
+        DataSourceUtilities.SetCreatedAndModifiedOn(e.InputParameters)
     End Sub
 
     Protected Sub ObjectDataSource2_Updating(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource2.Updating
         e.InputParameters("AccountHolidayTypeId") = ToGuid(e.InputParameters("AccountHolidayTypeId"))
         e.InputParameters("MasterHolidayTypeDetailId") = ToGuid(e.InputParameters("MasterHolidayTypeDetailId"))
-        If CStr(e.InputParameters("HolidayDate")) = "" Then e.InputParameters("HolidayDate") = Nothing
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters, "HolidayDate")
+        DataSourceUtilities.SetModifiedOn(e.InputParameters)
     End Sub
 End Class

@@ -5,8 +5,6 @@ Partial Public Class AccountAdmin_Controls_ctlAccountPagePermissionList
 
     ''' <summary>An empty field comes as ""; the adapter takes Nothing for no value.</summary>
     Protected Sub ObjectDataSource1_Writing(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Inserting, ObjectDataSource1.Updating
-        For Each key As String In New String() {"SystemPermissionId", "TillDate", "TillHours"}
-            If CStr(e.InputParameters(key)) = "" Then e.InputParameters(key) = Nothing
-        Next
+        DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters, "SystemPermissionId", "TillDate", "TillHours")
     End Sub
 End Class

@@ -4,11 +4,10 @@ Partial Public Class AccountAdmin_Controls_ctlAccountTaskTypeList
     Protected WithEvents ObjectDataSource1 As Global.System.Web.UI.WebControls.ObjectDataSource
 
     Protected Sub ObjectDataSource1_Inserting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Inserting
-        e.InputParameters("CreatedOn") = Now
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetCreatedAndModifiedOn(e.InputParameters)
     End Sub
 
     Protected Sub ObjectDataSource1_Updating(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Updating
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetModifiedOn(e.InputParameters)
     End Sub
 End Class

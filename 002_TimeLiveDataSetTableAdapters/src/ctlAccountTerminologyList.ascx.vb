@@ -5,12 +5,11 @@ Partial Public Class AccountAdmin_Controls_ctlAccountTerminologyList
 
     Protected Sub ObjectDataSource1_Inserting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Inserting
         DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters)
-        e.InputParameters("CreatedOn") = Now
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetCreatedAndModifiedOn(e.InputParameters)
     End Sub
 
     Protected Sub ObjectDataSource1_Updating(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Updating
         DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters)
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetModifiedOn(e.InputParameters)
     End Sub
 End Class

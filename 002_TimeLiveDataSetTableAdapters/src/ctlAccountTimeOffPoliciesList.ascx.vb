@@ -6,13 +6,12 @@ Partial Public Class AccountAdmin_Controls_ctlAccountTimeOffPoliciesList
     Protected Sub ObjectDataSource1_Inserting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Inserting
         DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters)
         e.InputParameters("AccountTimeOffPolicyId") = System.Guid.NewGuid
-        e.InputParameters("CreatedOn") = Now
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetCreatedAndModifiedOn(e.InputParameters)
     End Sub
 
     Protected Sub ObjectDataSource1_Updating(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Updating
         DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters)
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetModifiedOn(e.InputParameters)
         ' The kept Guid comes back from the page as text.
         If TypeOf e.InputParameters("MasterTimeOffPolicyId") Is String Then e.InputParameters("MasterTimeOffPolicyId") = New Guid(CStr(e.InputParameters("MasterTimeOffPolicyId")))
     End Sub

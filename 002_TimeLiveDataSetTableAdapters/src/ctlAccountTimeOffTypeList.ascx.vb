@@ -5,12 +5,11 @@ Partial Public Class AccountAdmin_Controls_ctlAccountTimeOffTypeList
 
     Protected Sub ObjectDataSource1_Inserting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Inserting
         e.InputParameters("AccountTimeOffTypeId") = Guid.NewGuid
-        e.InputParameters("CreatedOn") = Now
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetCreatedAndModifiedOn(e.InputParameters)
     End Sub
 
     Protected Sub ObjectDataSource1_Updating(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Updating
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetModifiedOn(e.InputParameters)
         ' The hidden field gives the master type's id as text (empty when there is none).
         If String.IsNullOrEmpty(CStr(e.InputParameters("MasterTimeOffTypeId"))) Then
             e.InputParameters("MasterTimeOffTypeId") = Nothing

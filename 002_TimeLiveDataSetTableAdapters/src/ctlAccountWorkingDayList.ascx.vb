@@ -5,8 +5,7 @@ Partial Public Class Employee_Controls_ctlAccountWorkingDayList
 
     Protected Sub ObjectDataSource1_Inserting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Inserting
         e.InputParameters("AccountWorkingDayTypeId") = Guid.NewGuid
-        e.InputParameters("CreatedOn") = Now
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetCreatedAndModifiedOn(e.InputParameters)
     End Sub
 
     ''' <summary>
@@ -17,6 +16,6 @@ Partial Public Class Employee_Controls_ctlAccountWorkingDayList
         For Each p As Parameter In ObjectDataSource1.UpdateParameters
             If e.InputParameters(p.Name) Is Nothing Then e.InputParameters(p.Name) = If(row.IsNull(p.Name), Nothing, row(p.Name))
         Next
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetModifiedOn(e.InputParameters)
     End Sub
 End Class

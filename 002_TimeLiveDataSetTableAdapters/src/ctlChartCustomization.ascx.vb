@@ -23,7 +23,7 @@ Partial Public Class Employee_Controls_ctlChartCustomization
         For Each p As Parameter In ObjectDataSource2.UpdateParameters
             If e.InputParameters(p.Name) Is Nothing Then e.InputParameters(p.Name) = If(row.IsNull(p.Name), Nothing, row(p.Name))
         Next
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetModifiedOn(e.InputParameters)
     End Sub
 
     Protected Sub ObjectDataSource2_Updated(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceStatusEventArgs) Handles ObjectDataSource2.Updated

@@ -6,8 +6,7 @@ Partial Public Class AccountAdmin_Controls_ctlPayPeriodList
     Protected Sub ObjectDataSource1_Inserting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Inserting
         DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters)
         e.InputParameters("AccountTimesheetPeriodTypeId") = System.Guid.NewGuid
-        e.InputParameters("CreatedOn") = Now
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetCreatedAndModifiedOn(e.InputParameters)
         ' These come from the form as text; the adapter's parameters are Nullable(Of Short).
         For Each Name As String In New String() {"SystemInitialDaysOfThePeriodId", "InitialDayOfTheMonth"}
             If TypeOf e.InputParameters(Name) Is String Then e.InputParameters(Name) = CShort(e.InputParameters(Name))
@@ -16,6 +15,6 @@ Partial Public Class AccountAdmin_Controls_ctlPayPeriodList
 
     Protected Sub ObjectDataSource1_Updating(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.ObjectDataSourceMethodEventArgs) Handles ObjectDataSource1.Updating
         DataSourceUtilities.SetEmptyTextToNothing(e.InputParameters)
-        e.InputParameters("ModifiedOn") = Now
+        DataSourceUtilities.SetModifiedOn(e.InputParameters)
     End Sub
 End Class

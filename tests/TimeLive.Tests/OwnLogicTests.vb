@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Text.RegularExpressions
 Imports System.Web.UI.DataVisualization.Charting
 Imports System.Web.UI.WebControls
@@ -34,7 +33,7 @@ Public Class OwnLogicTests
         Dim account = Db.Account(user)
         Dim kept = Db.Project(account, "Kept")
         Dim dropped = Db.Project(account, "Dropped")
-        Db.Run("INSERT INTO AccountProjectEmployee (AccountId, AccountProjectId, AccountEmployeeId) VALUES (@p0, @p1, @p2)", account.AccountId, dropped, account.EmployeeId)
+        Rows.Execute("INSERT INTO AccountProjectEmployee (AccountId, AccountProjectId, AccountEmployeeId) VALUES (@p0, @p1, @p2)", account.AccountId, dropped, account.EmployeeId)
         Dim url = EmployeeProjectPage & "?AccountEmployeeId=" & account.EmployeeId
         Dim page = site.Get(url)
         Dim html = Site.Body(page)
@@ -43,8 +42,8 @@ Public Class OwnLogicTests
             {box("Kept"), "on"}, {box("Dropped"), Nothing}, {Field(html, "Update"), "Update"}})
 
         Dim assigned = "SELECT COUNT(*) FROM AccountProjectEmployee WHERE AccountProjectId = @p0 AND AccountEmployeeId = @p1"
-        Assert.Equal(1, CInt(Db.Run(assigned, kept, account.EmployeeId)))
-        Assert.Equal(0, CInt(Db.Run(assigned, dropped, account.EmployeeId)))
+        Assert.Equal(1, CInt(Rows.Scalar(assigned, kept, account.EmployeeId)))
+        Assert.Equal(0, CInt(Rows.Scalar(assigned, dropped, account.EmployeeId)))
     End Sub
 
     <Fact>
@@ -177,7 +176,7 @@ Public Class OwnLogicTests
         Return site.Client.PostAsync(New Uri(page.RequestMessage.RequestUri, action), New FormUrlEncodedContent(fields)).Result
     End Function
 
-    ''' <summary>The database of the running site.</summary>
+    ''' <summary>Rows of the running site's database that no screen creates, written through Rows.</summary>
     Private Class Db
         Public Class Ids
             Public AccountId As Integer
@@ -185,42 +184,24 @@ Public Class OwnLogicTests
             Public ClientId As Integer
         End Class
 
-        ''' <summary>DB_CONNECTION; by default the stand-in that web.config names.</summary>
-        Shared Function ConnectionString() As String
-            Dim connection = Environment.GetEnvironmentVariable("DB_CONNECTION")
-            Return If(String.IsNullOrEmpty(connection), "Data Source=127.0.0.1,14330;Initial Catalog=TimeLive;User ID=sa;Password=sa", connection)
-        End Function
-
-        ''' <summary>Runs the SQL with @p0, @p1... and gives the first value of its result.</summary>
-        Shared Function Run(sql As String, ParamArray values() As Object) As Object
-            Using connection As New SqlConnection(ConnectionString())
-                connection.Open()
-                Dim command As New SqlCommand(sql, connection)
-                For i = 0 To values.Length - 1
-                    command.Parameters.AddWithValue("@p" & i, values(i))
-                Next
-                Return command.ExecuteScalar()
-            End Using
-        End Function
-
         ''' <summary>The signed-in user's account and employee, and a client to put projects under.</summary>
         Shared Function Account(userName As String) As Ids
-            Dim ids As New Ids With {.EmployeeId = CInt(Run("SELECT AccountEmployeeId FROM AccountEmployee WHERE Username = @p0", userName))}
-            ids.AccountId = CInt(Run("SELECT AccountId FROM AccountEmployee WHERE AccountEmployeeId = @p0", ids.EmployeeId))
-            ids.ClientId = CInt(Run("INSERT INTO AccountParty (AccountId, PartyTypeId, PartyName, PartyNick) VALUES (@p0, 1, 'Client', 'C'); SELECT SCOPE_IDENTITY()", ids.AccountId))
+            Dim ids As New Ids With {.EmployeeId = CInt(Rows.Scalar("SELECT AccountEmployeeId FROM AccountEmployee WHERE Username = @p0", userName))}
+            ids.AccountId = CInt(Rows.Scalar("SELECT AccountId FROM AccountEmployee WHERE AccountEmployeeId = @p0", ids.EmployeeId))
+            ids.ClientId = CInt(Rows.Scalar("INSERT INTO AccountParty (AccountId, PartyTypeId, PartyName, PartyNick) VALUES (@p0, 1, 'Client', 'C'); SELECT SCOPE_IDENTITY()", ids.AccountId))
             Return ids
         End Function
 
         Shared Function Project(ids As Ids, name As String) As Integer
-            Return CInt(Run("INSERT INTO AccountProject (AccountId, ProjectName, ProjectDescription, ProjectCode, AccountClientId, ProjectManagerEmployeeId, ProjectStatusId, IsActive, IsTemplate, IsDisabled, IsDeleted) " &
-                            "VALUES (@p0, @p1, @p1, @p1, @p2, @p3, 0, 1, 0, 0, 0); SELECT SCOPE_IDENTITY()", ids.AccountId, name, ids.ClientId, ids.EmployeeId))
+            Return CInt(Rows.Scalar("INSERT INTO AccountProject (AccountId, ProjectName, ProjectDescription, ProjectCode, AccountClientId, ProjectManagerEmployeeId, ProjectStatusId, IsActive, IsTemplate, IsDisabled, IsDeleted) " &
+                                    "VALUES (@p0, @p1, @p1, @p1, @p2, @p3, 0, 1, 0, 0, 0); SELECT SCOPE_IDENTITY()", ids.AccountId, name, ids.ClientId, ids.EmployeeId))
         End Function
 
         ''' <summary>An open task of the project, assigned to the signed-in employee.</summary>
         Shared Sub Task(ids As Ids, project As Integer, name As String, completedPercent As Integer, deadline As String)
-            Dim task = Run("INSERT INTO AccountProjectTask (AccountProjectId, TaskName, TaskDescription, AccountTaskTypeId, AccountPriorityId, AccountProjectMilestoneId, DeadlineDate, CompletedPercent, Completed, IsDisabled, IsParentTask, IsForAllEmployees) " &
-                           "VALUES (@p0, @p1, @p1, 0, 0, 0, @p2, @p3, 0, 0, 0, 0); SELECT SCOPE_IDENTITY()", project, name, Date.Parse(deadline, Globalization.CultureInfo.InvariantCulture), completedPercent)
-            Run("INSERT INTO AccountProjectTaskEmployee (AccountProjectTaskId, AccountEmployeeId) VALUES (@p0, @p1)", task, ids.EmployeeId)
+            Dim task = Rows.Scalar("INSERT INTO AccountProjectTask (AccountProjectId, TaskName, TaskDescription, AccountTaskTypeId, AccountPriorityId, AccountProjectMilestoneId, DeadlineDate, CompletedPercent, Completed, IsDisabled, IsParentTask, IsForAllEmployees) " &
+                                   "VALUES (@p0, @p1, @p1, 0, 0, 0, @p2, @p3, 0, 0, 0, 0); SELECT SCOPE_IDENTITY()", project, name, Date.Parse(deadline, Globalization.CultureInfo.InvariantCulture), completedPercent)
+            Rows.Execute("INSERT INTO AccountProjectTaskEmployee (AccountProjectTaskId, AccountEmployeeId) VALUES (@p0, @p1)", task, ids.EmployeeId)
         End Sub
     End Class
 End Class

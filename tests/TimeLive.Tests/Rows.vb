@@ -1,6 +1,7 @@
 ''' <summary>
-''' The rows a data test starts from, written straight to the database that App.config names (the SQL Server
+''' The rows a data test starts from, written straight to the database (ConnectionString: the SQL Server
 ''' stand-in that ./run.sh test starts, loaded with App_Data/TimeLive.sql). Each test makes its own account.
+''' Scalar and Execute run any other SQL a test needs there.
 ''' </summary>
 Public Module Rows
     ''' <summary>
@@ -17,15 +18,34 @@ Public Module Rows
         Return If(IsDBNull(value), 0, CInt(value))
     End Function
 
+    ''' <summary>
+    ''' The database of the running site: DB_CONNECTION when it is set, else the one App.config names (the stand-in that
+    ''' web.config names, which the program's adapters in these tests use too).
+    ''' </summary>
+    Public ReadOnly Property ConnectionString As String
+        Get
+            Dim connection = Environment.GetEnvironmentVariable("DB_CONNECTION")
+            Return If(String.IsNullOrEmpty(connection), ConfigurationManager.ConnectionStrings("LiveConnectionString").ConnectionString, connection)
+        End Get
+    End Property
+
     ''' <summary>Runs a statement with parameters @p0, @p1, ... and returns the first value it selects.</summary>
     Public Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using connection As New SqlConnection(ConfigurationManager.ConnectionStrings("LiveConnectionString").ConnectionString),
-              command As New SqlCommand(sql, connection)
+        Return Run(sql, values, Function(command) command.ExecuteScalar())
+    End Function
+
+    ''' <summary>Runs a statement with parameters @p0, @p1, ... and returns the number of rows it changed.</summary>
+    Public Function Execute(sql As String, ParamArray values() As Object) As Integer
+        Return Run(sql, values, Function(command) command.ExecuteNonQuery())
+    End Function
+
+    Private Function Run(Of T)(sql As String, values() As Object, perform As Func(Of SqlCommand, T)) As T
+        Using connection As New SqlConnection(ConnectionString), command As New SqlCommand(sql, connection)
             For i = 0 To values.Length - 1
                 command.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
             Next
             connection.Open()
-            Return command.ExecuteScalar()
+            Return perform(command)
         End Using
     End Function
 

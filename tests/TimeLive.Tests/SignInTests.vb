@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 ''' <summary>
 ''' Sign-up, sign-in and the page guard of the masters.
 ''' </summary>
@@ -38,25 +36,10 @@ Public Class SignInTests
     Public Sub APageWithoutRightsGoesToNoPermission()
         Dim site As New Site()
         Dim username = site.SignUp()
-        Using connection As New SqlConnection(DatabaseConnectionString)
-            connection.Open()
-            Dim command As New SqlCommand("UPDATE AccountEmployee SET AccountRoleId = (SELECT AccountRoleId FROM AccountRole WHERE AccountRole.AccountId = AccountEmployee.AccountId AND MasterAccountRoleId = 4) WHERE Username = @Username", connection)
-            command.Parameters.AddWithValue("@Username", username)
-            Assert.Equal(1, command.ExecuteNonQuery())
-        End Using
+        Assert.Equal(1, Rows.Execute("UPDATE AccountEmployee SET AccountRoleId = (SELECT AccountRoleId FROM AccountRole WHERE AccountRole.AccountId = AccountEmployee.AccountId AND MasterAccountRoleId = 4) WHERE Username = @p0", username))
         site.SignIn(username, "secret")
         Dim response = site.Get("AccountAdmin/AccountTaxZone.aspx")
         Assert.Equal("/Employee/NoPermission.aspx", Site.PageOf(response))
         Assert.Contains("Your role has no permission to open that page.", Site.Body(response))
     End Sub
-
-    ''' <summary>
-    ''' The database of the running site (DB_CONNECTION; by default the stand-in that web.config names).
-    ''' </summary>
-    Private Shared ReadOnly Property DatabaseConnectionString As String
-        Get
-            Dim connection = Environment.GetEnvironmentVariable("DB_CONNECTION")
-            Return If(String.IsNullOrEmpty(connection), "Data Source=127.0.0.1,14330;Initial Catalog=TimeLive;User ID=sa;Password=sa", connection)
-        End Get
-    End Property
 End Class

@@ -102,8 +102,8 @@ Public Class OwnLogicTests
     End Sub
 
     ''' <summary>
-    ''' No page holds the report filters: their own code runs on dropdowns as their markup fills them ("All" is -1
-    ''' for the active status, 0 for the lists).
+    ''' No page holds the report filters: their own code runs on dropdowns as their markup fills them (True or False
+    ''' for the active status, whole numbers for the lists).
     ''' </summary>
     <Fact>
     Public Sub FilterRaisesFilterClickWithTheChosenValues()
@@ -111,8 +111,8 @@ Public Class OwnLogicTests
         Dim projectFilter As Object() = Nothing
         AddHandler projects.FilterClick, Sub(client, active, status) projectFilter = {client, active, status}
         Run(projects, "btnShow_Click", New Dictionary(Of String, Object) From {
-            {"ddlClientName", Choice("7")}, {"ddlActiveStatus", Choice("-1")}, {"ddlProjectStatus", Choice("0")}})
-        Assert.Equal(New Object() {7, -1, 0}, projectFilter)
+            {"ddlClientName", Choice("7")}, {"ddlActiveStatus", Choice("True")}, {"ddlProjectStatus", Choice("5")}})
+        Assert.Equal(New Object() {7, True, 5}, projectFilter)
 
         Dim employees As New Reports_ControlsReports_fltEmployeeListReport()
         Dim employeeFilter As Object() = Nothing

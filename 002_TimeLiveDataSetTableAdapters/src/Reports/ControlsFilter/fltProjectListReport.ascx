@@ -17,9 +17,8 @@
                 <td><asp:Literal ID="Literal4" runat="server" Text="Active" /></td>
                 <td>
                     <asp:DropDownList ID="ddlActiveStatus" runat="server">
-                        <asp:ListItem Value="-1" Text="All" />
-                        <asp:ListItem Value="1" Text="Active" />
-                        <asp:ListItem Value="0" Text="Inactive" />
+                        <asp:ListItem Value="True" Text="Active" />
+                        <asp:ListItem Value="False" Text="Inactive" />
                     </asp:DropDownList>
                 </td>
             </tr>

@@ -75,6 +75,7 @@ namespace ProjectManagement
         void mService_GetProjectsCompleted(object sender, GetProjectsCompletedEventArgs e)
         {
             List<TaskInfo> list = new List<TaskInfo>();
+            if (e.Error == null && e.Result != null)
             foreach (var c in e.Result)
             {
                 list.Add(new TaskInfo()

@@ -357,7 +357,7 @@ namespace IxmeRel.Util
 					new SMDateTime(mtzs[0], year, (int)tzi.StandardDate.wMonth,  (int)1).
 						SetDayOfWeekInMonth((int)tzi.StandardDate.wDay, (DayOfWeek)tzi.StandardDate.wDayOfWeek).
 						SetTimeOfDay((int)tzi.StandardDate.wHour, (int)tzi.StandardDate.wMinute, 0).
-						AddMinutes(tzi.Bias);
+						AddMinutes(tzi.Bias + tzi.DaylightBias);
 				
 				// DaylightBias is negated so that the usual negative bias for a forward change
 				// yields a positive shift.

@@ -37,11 +37,10 @@ namespace IxmeRel.Util
 
 		public static bool IsWinXP()
 		{
-			// Major >= 5 together with Minor >= 1 also rejects any version whose minor number is
-			// 0, even when the major is above 5.
+			// Accepts 5.1 and any later version, including those whose minor number is 0.
 			if (Environment.OSVersion.Platform == PlatformID.Win32NT 
-				&& Environment.OSVersion.Version.Major >= 5
-				&& Environment.OSVersion.Version.Minor >= 1)
+				&& (Environment.OSVersion.Version.Major > 5
+				|| (Environment.OSVersion.Version.Major == 5 && Environment.OSVersion.Version.Minor >= 1)))
 			{
 				return true;
 			}
@@ -119,13 +118,17 @@ namespace IxmeRel.Util
 			{
 				string s = @"SOFTWARE\Microsoft\Windows" + (IsWinNT() ? " NT" : "") + @"\CurrentVersion\Time Zones\" + tzname;
 				// Appends the suffix that GetTimeZones stripped, unless the caller already passed
-				// the full key name.
+				// the full key name; falls back to the name as given if no such key exists.
+				RegistryKey regkey = null;
 				if (IsWinNT() && -1 == tzname.IndexOf(" Standard Time"))
 				{
-					s = s + " Standard Time";
+					regkey = Registry.LocalMachine.OpenSubKey(s + " Standard Time");
 				}
 
-				RegistryKey regkey = Registry.LocalMachine.OpenSubKey(s);
+				if (null == regkey)
+				{
+					regkey = Registry.LocalMachine.OpenSubKey(s);
+				}
 				if(null == regkey)
 				{
 					return false;

@@ -147,7 +147,7 @@ Namespace AccountEmployeeDashboardTableAdapters
                 "eeId, CreatedOn, IsPanelView, ModifiedByEmployeeId, ModifiedOn, SystemEmployeeDa"& _ 
                 "shboardId, SystemEmployeeDashboardName FROM VueAccountEmployeeDashboard WHERE (Ac"& _ 
                 "countId = @AccountId) AND (AccountEmployeeId = @AccountEmployeeId) AND (IsPanelV"& _ 
-                "iew = 2)"
+                "iew = 0)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AccountId", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "AccountId", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AccountEmployeeId", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "AccountEmployeeId", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

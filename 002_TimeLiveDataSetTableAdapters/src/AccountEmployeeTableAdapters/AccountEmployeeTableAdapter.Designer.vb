@@ -2388,8 +2388,11 @@ Namespace AccountEmployeeTableAdapters
             command.CommandText = commandText
             command.Parameters.Add("@AccountId", SqlDbType.Int).Value = AccountId
             command.CommandTimeout = 1000
-            Dim data As Integer = command.ExecuteNonQuery()
-            customFieldConnection.Close()
+            Try
+                Dim data As Integer = command.ExecuteNonQuery()
+            Finally
+                customFieldConnection.Close()
+            End Try
 
         End Function
     End Class

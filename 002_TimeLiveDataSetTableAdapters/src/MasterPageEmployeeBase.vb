@@ -42,9 +42,9 @@ Public Class MasterPageEmployeeBase
             If Me.Page.IsCallback Then
                 DevExpress.Web.ASPxClasses.ASPxWebControl.RedirectOnCallback("~/Employee/NoPermission.aspx")
             Else
-                ' False keeps the request running, so the rest of the page lifecycle still
-                ' executes.
-                Response.Redirect("~/Employee/NoPermission.aspx", False)
+                ' True ends the request, so the rest of the page lifecycle does not
+                ' execute.
+                Response.Redirect("~/Employee/NoPermission.aspx", True)
             End If
         End If
     End Sub

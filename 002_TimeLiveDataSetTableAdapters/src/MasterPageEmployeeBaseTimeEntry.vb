@@ -19,8 +19,8 @@ Public Class MasterPageEmployeeBaseTimeEntry
 
         'Check Page Permission
         If Not AccountPagePermissionBLL.IsPageHasRightsByPage(Me.Page) Then
-            ' False lets the page lifecycle continue after the redirect is queued.
-            Response.Redirect("~/Employee/NoPermission.aspx", False)
+            ' True ends the request once the redirect is queued.
+            Response.Redirect("~/Employee/NoPermission.aspx", True)
         End If
     End Sub
 

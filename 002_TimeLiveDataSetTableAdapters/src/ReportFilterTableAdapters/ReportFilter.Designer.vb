@@ -333,8 +333,8 @@ Namespace ReportFilterTableAdapters
             Me._commandCollection(1).CommandText = "SELECT     AccountId, AccountReportCategory, AccountReportCategoryId, AccountReport"& _ 
                 "Id, ReportDescription, ReportIconPath, ReportName,SystemReportId,SystemReportTyp"& _ 
                 "eId"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM         vueAccountReport"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     (AccountId IS NULL)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UNION ALL"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELE"& _ 
-                "CT     AccountReportCategory, AccountReportId, AccountReportCategoryId, ReportName, R"& _ 
-                "eportDescription, ReportIconPath, AccountId, SystemReportId , SystemReportTypeId"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM         vueAcco"& _ 
+                "CT     AccountId, AccountReportCategory, AccountReportCategoryId, AccountReportId, R"& _ 
+                "eportDescription, ReportIconPath, ReportName, SystemReportId , SystemReportTypeId"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM         vueAcco"& _ 
                 "untReport AS vueAccountReport_1"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     (AccountId = @AccountId) And  (AccountReportId IN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      "& _ 
                 "    (SELECT     SystemReportId"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                            FROM          AccountReport"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"          "& _ 
                 "                  WHERE      (AccountId = @AccountID)))"

@@ -233,7 +233,8 @@ Namespace TimeLiveDataSetTableAdapters
                 "dbo.AccountExpenseType.AccountExpenseTypeId AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      dbo.Account"& _ 
                 "ExpenseTypeTaxCode.AccountId = dbo.AccountExpenseType.AccountId"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     (dbo.AccountEx"& _ 
                 "penseType.AccountTaxCodeId IS NOT NULL) AND (dbo.AccountExpenseType.AccountId = "& _ 
-                "@AccountId) AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      (dbo.AccountTaxZone.AccountId = @AccountId)"
+                "@AccountId) AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      (dbo.AccountTaxZone.AccountId = @AccountId)"& _ 
+                " AND (dbo.AccountExpenseTypeTaxCode.AccountExpenseTypeTaxCodeId IS NULL)"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AccountId", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AccountEmployeeId", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -32,8 +32,12 @@ Namespace TimeLiveDataSetTableAdapters
             cmd.Parameters.AddWithValue("@AccountId", AccountId)
             cmd.CommandText = sql
             cmd.CommandTimeout = 1000
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                cmd.Dispose()
+                con.Close()
+            End Try
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

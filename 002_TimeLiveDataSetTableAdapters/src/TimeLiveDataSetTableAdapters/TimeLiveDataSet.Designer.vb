@@ -297,7 +297,7 @@ Namespace TimeLiveDataSetTableAdapters
                 "  AccountWorkingDay.AccountWorkingDayTypeId"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM         SystemWorkingDay LEFT O"& _ 
                 "UTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      AccountWorkingDay ON SystemWorkingD"& _ 
                 "ay.WorkingDayNo = AccountWorkingDay.WorkingDayNo AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      AccountW"& _ 
-                "orkingDay.AccountId = @AccountId AND AccountWorkingDay.AccountWorkingDayTypeId = "& _ 
+                "orkingDay.AccountId = @AccountId AND AccountWorkingDay.AccountWorkingDayTypeId IS "& _ 
                 "NULL"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AccountId", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "AccountId", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -759,7 +759,7 @@ Namespace TimeLiveDataSetTableAdapters
             If AccountId <> -1 Then
                 sel &= "(AccountId = " & AccountId & ") And "
             End If
-            sel &= "(IsTemplate = 0) AND "
+            sel &= "(IsTemplate = " & If(IsTemplate, "1", "0") & ") AND "
             If Not Completed Then
                 sel &= "(Completed = 0) And "
             End If

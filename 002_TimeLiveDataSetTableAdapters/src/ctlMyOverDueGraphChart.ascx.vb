@@ -41,7 +41,6 @@ Partial Class Employee_Controls_ctlMyOverDueGraphChart
         Chart1.Series(0).LegendText = "#VALX (#VALY)"
         ' Each point's share of the total to one decimal, e.g. 3 of 12 shows 25.0%.
         Chart1.Series(0).Label = "#PERCENT{P1}"
-        Chart1.Series(0)("PieLabelStyle") = "Disabled"
     End Sub
 
     Protected Sub DropDownList1_DataBinding(sender As Object, e As EventArgs) Handles DropDownList1.DataBinding

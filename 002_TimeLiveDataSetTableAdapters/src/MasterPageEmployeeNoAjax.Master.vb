@@ -24,7 +24,7 @@ Public Class MasterPageEmployeeNoAjax
 
         'Check Page Permission
         If Not AccountPagePermissionBLL.IsPageHasRightsByPage(Me.Page) Then
-            Response.Redirect("~/Employee/NoPermission.aspx", False)
+            Response.Redirect("~/Employee/NoPermission.aspx", True)
         End If
     End Sub
 

@@ -30,15 +30,18 @@ Public Class SignInTests
     ''' <summary>
     ''' A user of the account's Employee role opens the administration home, which only Administrators may open. The
     ''' user is the signed-up administrator moved to that role in the database, as an administrator would on the
-    ''' employees screen.
+    ''' employees screen. The request ends at the redirect: the page itself neither runs on nor renders.
     ''' </summary>
     <Fact>
     Public Sub APageWithoutRightsGoesToNoPermission()
-        Dim site As New Site()
+        Dim site As New Site(followRedirects:=False)
         Dim username = site.SignUp()
         Assert.Equal(1, Rows.Execute("UPDATE AccountEmployee SET AccountRoleId = (SELECT AccountRoleId FROM AccountRole WHERE AccountRole.AccountId = AccountEmployee.AccountId AND MasterAccountRoleId = 4) WHERE Username = @p0", username))
         site.SignIn(username, "secret")
-        Dim response = site.Get("AccountAdmin/AccountTaxZone.aspx")
+        Dim redirect = site.Get("AccountAdmin/AccountTaxZone.aspx")
+        Assert.Equal(HttpStatusCode.Found, redirect.StatusCode)
+        Assert.DoesNotContain("<form", Site.Body(redirect))
+        Dim response = site.Get(redirect.Headers.Location.OriginalString)
         Assert.Equal("/Employee/NoPermission.aspx", Site.PageOf(response))
         Assert.Contains("Your role has no permission to open that page.", Site.Body(response))
     End Sub

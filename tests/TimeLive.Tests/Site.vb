@@ -14,8 +14,11 @@ Public Class Site
 
     Public ReadOnly Client As HttpClient
 
-    Public Sub New()
-        Dim handler As New HttpClientHandler() With {.CookieContainer = New CookieContainer(), .AllowAutoRedirect = True}
+    ''' <summary>
+    ''' With followRedirects False, a response is the one the site sends: a redirect with all that was written after it.
+    ''' </summary>
+    Public Sub New(Optional followRedirects As Boolean = True)
+        Dim handler As New HttpClientHandler() With {.CookieContainer = New CookieContainer(), .AllowAutoRedirect = followRedirects}
         Client = New HttpClient(handler) With {.BaseAddress = New Uri(BaseUrl), .Timeout = TimeSpan.FromSeconds(120)}
         Client.DefaultRequestHeaders.UserAgent.ParseAdd("Mozilla/5.0 (X11; Linux x86_64)")
     End Sub

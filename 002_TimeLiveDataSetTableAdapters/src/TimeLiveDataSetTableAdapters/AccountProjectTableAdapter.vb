@@ -78,8 +78,11 @@ Namespace TimeLiveDataSetTableAdapters
             cmd.CommandText = CommandText
             ' Timeout is in seconds.
             cmd.CommandTimeout = 1000
-            Dim result As Integer = cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                Dim result As Integer = cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Return Nothing
         End Function
 

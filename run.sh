@@ -10,7 +10,7 @@
 # (LiveConnectionString), loaded with the schema script App_Data/TimeLive.sql at each start.
 set -u
 ROOT=$(cd "$(dirname "$0")" && pwd)
-SITE=$ROOT/002_TimeLiveDataSetTableAdapters/src
+SITE=$ROOT/TimeLive/src
 PORT=${PORT:-8080}
 FCGI_PORT=${FCGI_PORT:-9000}
 RUN=${RUN_DIR:-/tmp/timelive-run}

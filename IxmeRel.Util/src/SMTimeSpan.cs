@@ -9,11 +9,11 @@ namespace IxmeRel.Util
 	[Serializable]
 	public struct SMTimeSpan : System.IComparable
 	{
-		public const long TicksPerDay = 864000000000;
-		public const long TicksPerHour = 36000000000;
-		public const long TicksPerMillisecond = 10000;
-		public const long TicksPerMinute = 600000000;
-		public const long TicksPerSecond = 10000000;
+		public const long TicksPerDay = TimeSpan.TicksPerDay;
+		public const long TicksPerHour = TimeSpan.TicksPerHour;
+		public const long TicksPerMillisecond = TimeSpan.TicksPerMillisecond;
+		public const long TicksPerMinute = TimeSpan.TicksPerMinute;
+		public const long TicksPerSecond = TimeSpan.TicksPerSecond;
 
 		private TimeSpan mts;
 
@@ -27,7 +27,7 @@ namespace IxmeRel.Util
 			// Fixed-width layout: sign, 8-digit days, hh:mm:ss, then 7 digits of sub-second ticks.
 			// Each part is taken as an absolute value so only the leading sign shows. Example:
 			// -1.5 s gives "-00000000.00:00:01.5000000".
-			string r = String.Format("{0}{1:d8}.{2:d2}:{3:d2}:{4:d2}.{5:d7}",
+			return String.Format("{0}{1:d8}.{2:d2}:{3:d2}:{4:d2}.{5:d7}",
 										mts.Ticks >= 0 ? "+" : "-",
 										Math.Abs(Days),
 										Math.Abs(Hours),
@@ -35,7 +35,6 @@ namespace IxmeRel.Util
 										Math.Abs(Seconds),
 										Math.Abs(SMMath.Rem(mts.Ticks, TicksPerSecond))
 										);
-			return r;
 		}
 		
 		public static explicit operator TimeSpan(SMTimeSpan ts)
@@ -151,8 +150,7 @@ namespace IxmeRel.Util
 			{
 				// Decimal division keeps the fraction exactly where a double would round. Example:
 				// 1.5 days of ticks gives 1.5.
-				Decimal d1 = SMMath.Quo((Decimal) mts.Ticks, (Decimal) SMTimeSpan.TicksPerDay);
-				return d1;
+				return SMMath.Quo((Decimal) mts.Ticks, (Decimal) SMTimeSpan.TicksPerDay);
 			}
 		}
 		
@@ -160,8 +158,7 @@ namespace IxmeRel.Util
 		{
 			get
 			{
-				Decimal d1 = SMMath.Quo((Decimal) mts.Ticks, (Decimal) SMTimeSpan.TicksPerHour);
-				return d1;
+				return SMMath.Quo((Decimal) mts.Ticks, (Decimal) SMTimeSpan.TicksPerHour);
 			}
 		}
 		
@@ -169,8 +166,7 @@ namespace IxmeRel.Util
 		{
 			get
 			{
-				Decimal d1 = SMMath.Quo((Decimal) mts.Ticks, (Decimal) SMTimeSpan.TicksPerMillisecond);
-				return d1;
+				return SMMath.Quo((Decimal) mts.Ticks, (Decimal) SMTimeSpan.TicksPerMillisecond);
 			}
 		}
 		
@@ -178,8 +174,7 @@ namespace IxmeRel.Util
 		{
 			get
 			{
-				Decimal d1 = SMMath.Quo((Decimal) mts.Ticks, (Decimal) SMTimeSpan.TicksPerMinute);
-				return d1;
+				return SMMath.Quo((Decimal) mts.Ticks, (Decimal) SMTimeSpan.TicksPerMinute);
 			}
 		}
 		
@@ -187,8 +182,7 @@ namespace IxmeRel.Util
 		{
 			get
 			{
-				Decimal d1 = SMMath.Quo((Decimal) mts.Ticks, (Decimal) SMTimeSpan.TicksPerSecond);
-				return d1;
+				return SMMath.Quo((Decimal) mts.Ticks, (Decimal) SMTimeSpan.TicksPerSecond);
 			}
 		}
 
@@ -196,39 +190,33 @@ namespace IxmeRel.Util
 		{
 			get
 			{
-				long l = mts.Ticks;
-				return l;
+				return mts.Ticks;
 			}
 		}
 		
 		public SMTimeSpan Add(SMTimeSpan value)
 		{
-			SMTimeSpan ts = new SMTimeSpan(this.mts.Add(value.mts).Ticks);
-			return ts;
+			return new SMTimeSpan(this.mts.Add(value.mts).Ticks);
 		}
 
 		public SMTimeSpan Subtract(SMTimeSpan value)
 		{
-			SMTimeSpan ts = new SMTimeSpan(this.mts.Subtract(value.mts).Ticks);
-			return ts;
+			return new SMTimeSpan(this.mts.Subtract(value.mts).Ticks);
 		}
 
 		public SMTimeSpan Duration()
 		{
-			SMTimeSpan ts = new SMTimeSpan(this.mts.Duration().Ticks);
-			return ts;
+			return new SMTimeSpan(this.mts.Duration().Ticks);
 		}
 
 		public SMTimeSpan Negate()
 		{
-			SMTimeSpan ts = new SMTimeSpan(this.mts.Negate().Ticks);
-			return ts;
+			return new SMTimeSpan(this.mts.Negate().Ticks);
 		}
 
 		public static int Compare(SMTimeSpan t1, SMTimeSpan t2)
 		{
-			int r = TimeSpan.Compare(t1.mts, t2.mts);
-			return r;
+			return TimeSpan.Compare(t1.mts, t2.mts);
 		}
 
 		public int CompareTo(Object value)
@@ -244,14 +232,12 @@ namespace IxmeRel.Util
 				throw new ArgumentException("Argument must be a SMTimeSpan");
 			}
 
-			int rCompareTo = mts.CompareTo(((SMTimeSpan) value).mts);
-			return rCompareTo;
+			return mts.CompareTo(((SMTimeSpan) value).mts);
 		}
 
 		public static bool Equals(SMTimeSpan t1, SMTimeSpan t2)
 		{
-			bool rEquals = TimeSpan.Equals(t1.mts, t2.mts);
-			return rEquals;
+			return TimeSpan.Equals(t1.mts, t2.mts);
 		}
 		
 		public override bool Equals(Object value)
@@ -261,67 +247,56 @@ namespace IxmeRel.Util
 				return false;
 			}
 
-			bool rEquals = mts.Equals(((SMTimeSpan) value).mts);
-			return rEquals;
+			return mts.Equals(((SMTimeSpan) value).mts);
 		}
 
 		public override int GetHashCode()
 		{
-			int rHashCode = mts.GetHashCode();
-			return rHashCode;
+			return mts.GetHashCode();
 		}
 
 		public static SMTimeSpan FromDays(Decimal value)
 		{
 			// The cast to long truncates toward zero, so fractions below one tick are lost. Values
 			// beyond the long range throw OverflowException.
-			SMTimeSpan ts = new SMTimeSpan((long) (value*SMTimeSpan.TicksPerDay));
-			return ts;
+			return new SMTimeSpan((long) (value*SMTimeSpan.TicksPerDay));
 		}
 
 		public static SMTimeSpan FromHours(Decimal value)
 		{
-			SMTimeSpan ts = new SMTimeSpan((long) (value*SMTimeSpan.TicksPerHour));
-			return ts;
+			return new SMTimeSpan((long) (value*SMTimeSpan.TicksPerHour));
 		}
 
 		public static SMTimeSpan FromMilliseconds(Decimal value)
 		{
-			SMTimeSpan ts = new SMTimeSpan((long) (value*SMTimeSpan.TicksPerMillisecond));
-			return ts;
+			return new SMTimeSpan((long) (value*SMTimeSpan.TicksPerMillisecond));
 		}
 
 		public static SMTimeSpan FromMinutes(Decimal value)
 		{
-			SMTimeSpan ts = new SMTimeSpan((long) (value*SMTimeSpan.TicksPerMinute));
-			return ts;
+			return new SMTimeSpan((long) (value*SMTimeSpan.TicksPerMinute));
 		}
 
 		public static SMTimeSpan FromSeconds(Decimal value)
 		{
-			SMTimeSpan ts = new SMTimeSpan((long) (value*SMTimeSpan.TicksPerSecond));
-			return ts;
+			return new SMTimeSpan((long) (value*SMTimeSpan.TicksPerSecond));
 		}
 
 		public static SMTimeSpan FromTicks(long value)
 		{
-			SMTimeSpan ts = new SMTimeSpan(TimeSpan.FromTicks(value).Ticks);
-			return ts;
+			return new SMTimeSpan(TimeSpan.FromTicks(value).Ticks);
 		}
 		
 		public static SMTimeSpan FromNano100s(long value)
 		{
-			TimeSpan ts = TimeSpan.FromTicks(value);
-			SMTimeSpan sts = new SMTimeSpan(ts.Ticks);
-			return sts;
+			return new SMTimeSpan(TimeSpan.FromTicks(value).Ticks);
 		}
 
 		public static SMTimeSpan Parse(string s)
 		{
 			// Uses TimeSpan.Parse, so it does not accept the ToStringRaw format with a leading
 			// sign and 8-digit days.
-			SMTimeSpan r = new SMTimeSpan(TimeSpan.Parse(s).Ticks);
-			return r;
+			return new SMTimeSpan(TimeSpan.Parse(s).Ticks);
 		}
 		
 		public override String ToString()
@@ -331,66 +306,52 @@ namespace IxmeRel.Util
 
 		public static SMTimeSpan operator +(SMTimeSpan t1, SMTimeSpan t2)
 		{
-			TimeSpan tr = t1.mts + t2.mts;
-			SMTimeSpan str = new SMTimeSpan(tr.Ticks);
-			return str;
+			return new SMTimeSpan((t1.mts + t2.mts).Ticks);
 		}
 
 		public static SMTimeSpan operator -(SMTimeSpan t1, SMTimeSpan t2)
 		{
-			TimeSpan tr = t1.mts - t2.mts;
-			SMTimeSpan str = new SMTimeSpan(tr.Ticks);
-			return str;
+			return new SMTimeSpan((t1.mts - t2.mts).Ticks);
 		}
 
 		public static bool operator ==(SMTimeSpan t1, SMTimeSpan t2)
 		{
-			bool r = t1.mts == t2.mts;
-			return r;
+			return t1.mts == t2.mts;
 		}
 
 		public static bool operator !=(SMTimeSpan t1, SMTimeSpan t2)
 		{
-			bool r = t1.mts != t2.mts;
-			return r;
+			return t1.mts != t2.mts;
 		}
 		
 		public static bool operator <(SMTimeSpan t1, SMTimeSpan t2)
 		{
-			bool r = t1.mts < t2.mts;
-			return r;
+			return t1.mts < t2.mts;
 		}
 		
 		public static bool operator <=(SMTimeSpan t1, SMTimeSpan t2)
 		{
-			bool r = t1.mts <= t2.mts;
-			return r;
+			return t1.mts <= t2.mts;
 		}
 		
 		public static bool operator >(SMTimeSpan t1, SMTimeSpan t2)
 		{
-			bool r = t1.mts > t2.mts;
-			return r;
+			return t1.mts > t2.mts;
 		}
 
 		public static bool operator >=(SMTimeSpan t1, SMTimeSpan t2)
 		{
-			bool r = t1.mts >= t2.mts;
-			return r;
+			return t1.mts >= t2.mts;
 		}
 
 		public static SMTimeSpan operator +(SMTimeSpan t)
 		{
-			TimeSpan tr = + t.mts;
-			SMTimeSpan str = new SMTimeSpan(tr.Ticks);
-			return str;
+			return new SMTimeSpan((+ t.mts).Ticks);
 		}
 
 		public static SMTimeSpan operator -(SMTimeSpan t)
 		{
-			TimeSpan tr = - t.mts;
-			SMTimeSpan str = new SMTimeSpan(tr.Ticks);
-			return str;
+			return new SMTimeSpan((- t.mts).Ticks);
 		}
 
 		/// <summary>
@@ -399,12 +360,9 @@ namespace IxmeRel.Util
 		/// </summary>
 		static SMTimeSpan()
 		{
-			TimeSpan maxvalue = TimeSpan.MaxValue;
-			SMTimeSpan.MaxValue = new SMTimeSpan(maxvalue.Ticks);
-			TimeSpan minvalue = TimeSpan.MinValue;
-			SMTimeSpan.MinValue = new SMTimeSpan(minvalue.Ticks);
-			TimeSpan zero = TimeSpan.Zero;
-			SMTimeSpan.Zero = new SMTimeSpan(zero.Ticks);
+			SMTimeSpan.MaxValue = new SMTimeSpan(TimeSpan.MaxValue.Ticks);
+			SMTimeSpan.MinValue = new SMTimeSpan(TimeSpan.MinValue.Ticks);
+			SMTimeSpan.Zero = new SMTimeSpan(TimeSpan.Zero.Ticks);
 		}
 		
 	}

@@ -348,13 +348,13 @@ namespace IxmeRel.Util
 				// within the month, and adding Bias shifts the local transition time to UTC. For
 				// example, 02:00 with Bias -60 gives 01:00.
 				start	= 
-					new SMDateTime(mtzs[0], year, (int)tzi.DaylightDate.wMonth, (int)1).
+					new SMDateTime(mtzs[0], year, (int)tzi.DaylightDate.wMonth, 1).
 						SetDayOfWeekInMonth((int)tzi.DaylightDate.wDay, (DayOfWeek)tzi.DaylightDate.wDayOfWeek).
 						SetTimeOfDay((int)tzi.DaylightDate.wHour, (int)tzi.DaylightDate.wMinute, 0).
 						AddMinutes(tzi.Bias);
 				
 				end		= 
-					new SMDateTime(mtzs[0], year, (int)tzi.StandardDate.wMonth,  (int)1).
+					new SMDateTime(mtzs[0], year, (int)tzi.StandardDate.wMonth,  1).
 						SetDayOfWeekInMonth((int)tzi.StandardDate.wDay, (DayOfWeek)tzi.StandardDate.wDayOfWeek).
 						SetTimeOfDay((int)tzi.StandardDate.wHour, (int)tzi.StandardDate.wMinute, 0).
 						AddMinutes(tzi.Bias + tzi.DaylightBias);

@@ -127,8 +127,8 @@ namespace SmartMassEmail.Data.SqlClient
 		// Tracking stops even when no row was deleted, using a key built from the ID alone.
 		if(DataRepository.Provider.EnableEntityTracking)
 		{
-			string newKey = EntityLocator.ConstructKeyFromPkItems(typeof(EmailMessageDetail), id);
-			EntityManager.StopTracking(newKey);
+			string entityKey = EntityLocator.ConstructKeyFromPkItems(typeof(EmailMessageDetail), id);
+			EntityManager.StopTracking(entityKey);
 		}
 		
 		// A count of zero means no row matched the ID, so the method returns false. Any positive
@@ -254,7 +254,7 @@ namespace SmartMassEmail.Data.SqlClient
 			if (reader.NextResult() && reader.Read())
 			{
 				// get row count
-				count = (int) reader.GetInt32(0);
+				count = reader.GetInt32(0);
 			}
 		}
 		finally
@@ -300,7 +300,7 @@ namespace SmartMassEmail.Data.SqlClient
 			if (reader.NextResult() && reader.Read())
 			{
 				// get row count
-				count = (int) reader.GetInt32(0);
+				count = reader.GetInt32(0);
 			}
 		}
 		finally
@@ -360,7 +360,7 @@ namespace SmartMassEmail.Data.SqlClient
 			count = rows.Count;
 			if (reader.NextResult() && reader.Read())
 			{
-				count =  (int) reader.GetInt32(0);
+				count =  reader.GetInt32(0);
 			}
 		}
 		catch(Exception)
@@ -412,7 +412,7 @@ namespace SmartMassEmail.Data.SqlClient
 			if (reader.NextResult() && reader.Read())
 			{
 				// get row count
-				count = (int) reader.GetInt32(0);
+				count = reader.GetInt32(0);
 			}
 		}
 		finally
@@ -460,7 +460,7 @@ namespace SmartMassEmail.Data.SqlClient
 			if (reader.NextResult() && reader.Read())
 			{
 				// get row count
-				count = (int) reader.GetInt32(0);
+				count = reader.GetInt32(0);
 			}
 		}
 		finally

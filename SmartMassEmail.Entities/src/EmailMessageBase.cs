@@ -1178,13 +1178,11 @@ namespace SmartMassEmail.Entities
 		public override string ToString()
 		{
 			// The invariant culture keeps dates and numbers formatted the same on every machine.
-			CultureInfo culture = CultureInfo.InvariantCulture;
 			// Index 17 is the line break and 18 is the runtime type name, so the output starts
 			// with the type and each field sits on its own line.
-			string fmt = "{18}{17}- ID: {0}{17}- ChangeStamp: {1}{17}- Priority: {2}{17}- Status: {3}{17}- NumberOfRetry: {4}{17}- RetryTime: {5}{17}- MaximumRetry: {6}{17}- ExpiryDatetime: {7}{17}- ArrivedDateTime: {8}{17}- SenderInfo: {9}{17}- EmailTo: {10}{17}- EmailFrom: {11}{17}- EmailSubject: {12}{17}- EmailBody: {13}{17}- EmailCC: {14}{17}- EmailBCC: {15}{17}- IsHtml: {16}{17}";
 			return string.Format(
-				culture, 
-				fmt, 
+				CultureInfo.InvariantCulture, 
+				"{18}{17}- ID: {0}{17}- ChangeStamp: {1}{17}- Priority: {2}{17}- Status: {3}{17}- NumberOfRetry: {4}{17}- RetryTime: {5}{17}- MaximumRetry: {6}{17}- ExpiryDatetime: {7}{17}- ArrivedDateTime: {8}{17}- SenderInfo: {9}{17}- EmailTo: {10}{17}- EmailFrom: {11}{17}- EmailSubject: {12}{17}- EmailBody: {13}{17}- EmailCC: {14}{17}- EmailBCC: {15}{17}- IsHtml: {16}{17}", 
 				this.ID,
 				this.ChangeStamp,
 				this.Priority,

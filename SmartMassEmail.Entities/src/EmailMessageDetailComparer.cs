@@ -48,7 +48,7 @@ namespace SmartMassEmail.Entities{
         public int Compare(EmailMessageDetail a, EmailMessageDetail b){
 	        // A new comparer is built on every call from the member's name, such as "StringData".
 	        // Renaming an enum member changes which property is compared.
-	        EntityPropertyComparer comparer = new EntityPropertyComparer(((EmailMessageDetailColumn)whichComparison).ToString());
+	        EntityPropertyComparer comparer = new EntityPropertyComparer(whichComparison.ToString());
 	        return comparer.Compare(a,b);
         }
         #endregion

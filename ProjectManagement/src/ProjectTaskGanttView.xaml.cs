@@ -27,15 +27,15 @@ namespace ProjectManagement
             // projects arrive, not the employees.
             StartProgressBar();
 
-            System.ServiceModel.EndpointAddress add = new System.ServiceModel.EndpointAddress(WebServiceUtilities.GetTaskServiceURI());
-            System.ServiceModel.EndpointAddress add1 = new System.ServiceModel.EndpointAddress(WebServiceUtilities.GetEmployeeServiceURI());
+            System.ServiceModel.EndpointAddress taskServiceAddress = new System.ServiceModel.EndpointAddress(WebServiceUtilities.GetTaskServiceURI());
+            System.ServiceModel.EndpointAddress employeeServiceAddress = new System.ServiceModel.EndpointAddress(WebServiceUtilities.GetEmployeeServiceURI());
             // Read once from the checkbox's state when the view is built.
             ganttControl.IsReadOnly = (isReadOnly.IsChecked == true);
 
-            mService.Endpoint.Address = add;
-            employeeService.Endpoint.Address = add1;
-            mService.ChannelFactory.Endpoint.Address = add;
-            employeeService.ChannelFactory.Endpoint.Address = add1;
+            mService.Endpoint.Address = taskServiceAddress;
+            employeeService.Endpoint.Address = employeeServiceAddress;
+            mService.ChannelFactory.Endpoint.Address = taskServiceAddress;
+            employeeService.ChannelFactory.Endpoint.Address = employeeServiceAddress;
             mService.GetProjectsCompleted += new EventHandler<GetProjectsCompletedEventArgs>(mService_GetProjectsCompleted);
             employeeService.GetProjectGanttviewEmployeesCompleted += new EventHandler<GetProjectGanttviewEmployeesCompletedEventArgs>(employeeService_GetProjectGanttviewEmployeesCompleted);
 
@@ -57,10 +57,9 @@ namespace ProjectManagement
               
                 foreach (ProjectManagement.SREmployee.ProjectTaskEmployee item in e.Result)
                 {                   
-                    int EmpId = item.ID;
                     // Each resource gets its own schedule, so its tasks follow its own days, hours
                     // and holidays.
-                    WorkTimeSchedule r_wtschedule = CreateCustomScheduleByEmployee(EmpId, item.WorkingDays, item.HoursPerDay, item.HolidayDays);
+                    WorkTimeSchedule r_wtschedule = CreateCustomScheduleByEmployee(item.ID, item.WorkingDays, item.HoursPerDay, item.HolidayDays);
 
                     list.Add(new ResourceInfo() { ResourceID = item.ID,
                         ResourceName = item.Name, 

@@ -172,7 +172,7 @@ sealed class Tokens
                 if (w == W.SmallDateTime)
                 {
                     var mins = (int)Math.Round(dt.TimeOfDay.TotalMinutes); int days = (dt.Date - new DateTime(1900, 1, 1)).Days;
-                    if (mins >= 1440) { days++; mins = 0; }
+                    if (mins >= TimeSpan.MinutesPerDay) { days++; mins = 0; }
                     B(4); U16(days); U16(mins);
                 }
                 else

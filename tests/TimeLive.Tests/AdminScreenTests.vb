@@ -1,7 +1,7 @@
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' The admin screens of the first commit, used as a signed-in user would: a list screen (departments) adds,
+''' The admin screens, used as a signed-in user would: a list screen (departments) adds,
 ''' edits and deletes a row; a form screen (holiday type detail) saves.
 ''' </summary>
 Public Class AdminScreenTests

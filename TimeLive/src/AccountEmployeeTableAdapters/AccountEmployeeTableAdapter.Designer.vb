@@ -2389,7 +2389,7 @@ Namespace AccountEmployeeTableAdapters
             command.Parameters.Add("@AccountId", SqlDbType.Int).Value = AccountId
             command.CommandTimeout = 1000
             Try
-                Dim data As Integer = command.ExecuteNonQuery()
+                command.ExecuteNonQuery()
             Finally
                 customFieldConnection.Close()
             End Try

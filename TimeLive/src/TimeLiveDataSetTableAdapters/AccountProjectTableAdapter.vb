@@ -79,7 +79,7 @@ Namespace TimeLiveDataSetTableAdapters
             ' Timeout is in seconds.
             cmd.CommandTimeout = 1000
             Try
-                Dim result As Integer = cmd.ExecuteNonQuery()
+                cmd.ExecuteNonQuery()
             Finally
                 con.Close()
             End Try

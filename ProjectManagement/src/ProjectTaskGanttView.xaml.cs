@@ -114,9 +114,8 @@ namespace ProjectManagement
                 else if (WorkingDays.Contains(date.DayOfWeek.ToString()))
                 {
                     TimePeriodCollection periods = new TimePeriodCollection();
-                    // Starts HoursPerDay hours after date and lasts HoursPerDay hours. For a
-                    // midnight date and 8 hours, that is 08:00 to 16:00.
-                    periods.Add(new TimePeriod(date.AddHours(HoursPerDay), TimeSpan.FromHours(HoursPerDay)));
+                    // Starts at 08:00 and lasts HoursPerDay hours; 8 hours is 08:00 to 16:00.
+                    periods.Add(new TimePeriod(date.AddHours(8), TimeSpan.FromHours(HoursPerDay)));
                     return periods;
                  }
                 else

@@ -86,6 +86,19 @@ Public Class ExpenseDataSetTests
         Assert.Equal(billingExpenseId, billed.AccountTimeExpenseBillingExpenseId)
     End Sub
 
+    ''' <summary>AccountExpenseEntryTableAdapter: one employee's entries of a date are rejected and unsubmitted, no one else's.</summary>
+    <Fact>
+    Public Sub AnEmployeesEntriesOfADateAreMarkedAndNoOneElses()
+        Dim x = NewExpenses(), other = NewExpenses()
+        Dim adapter As New TimeLiveDataSetTableAdapters.AccountExpenseEntryTableAdapter()
+        Assert.Equal(1, adapter.UpdateRejected(True, New Date(2024, 5, 2), x.EmployeeId))
+        Assert.Equal(1, adapter.UpdateSubmitted(False, New Date(2024, 5, 2), x.EmployeeId))
+        Dim entries = adapter.GetDataByAccountEmployeeExpenseSheetId(x.SheetId).OrderBy(Function(r) r.AccountExpenseEntryDate).ToList()
+        Assert.Equal({True, False}, entries.Select(Function(r) r.Rejected))
+        Assert.Equal({False, True}, entries.Select(Function(r) r.Submitted))
+        Assert.True(adapter.GetDataByAccountEmployeeExpenseSheetId(other.SheetId).All(Function(r) Not r.Rejected And r.Submitted))
+    End Sub
+
     ''' <summary>dsExpenseByClient.vb: the expenses-by-client report's table, filled from vueAccountExpenseEntry.</summary>
     <Fact>
     Public Sub TheExpensesByClientReportReadsNamesAndAmounts()

@@ -193,8 +193,7 @@ Public Class OwnLogicTests
         End Function
 
         Shared Function Project(ids As Ids, name As String) As Integer
-            Return CInt(Rows.Scalar("INSERT INTO AccountProject (AccountId, ProjectName, ProjectDescription, ProjectCode, AccountClientId, ProjectManagerEmployeeId, ProjectStatusId, IsActive, IsTemplate, IsDisabled, IsDeleted) " &
-                                    "VALUES (@p0, @p1, @p1, @p1, @p2, @p3, 0, 1, 0, 0, 0); SELECT SCOPE_IDENTITY()", ids.AccountId, name, ids.ClientId, ids.EmployeeId))
+            Return NewProject(ids.AccountId, ids.EmployeeId, name, "AccountClientId", ids.ClientId, "ProjectStatusId", 0, "IsActive", True, "IsTemplate", False, "IsDisabled", False, "IsDeleted", False)
         End Function
 
         ''' <summary>An open task of the project, assigned to the signed-in employee.</summary>
